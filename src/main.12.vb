@@ -1,0 +1,466 @@
+#Region " IMPORTS "
+
+Imports System.Math
+Imports System.IO.Ports
+#End Region
+
+Partial Public Class main
+    Inherits System.Windows.Forms.Form
+
+#Region " DECLARATION "
+
+#End Region
+
+#Region " PARAMETER SETTING CLICK "
+    ''' <summary>
+    ''' Start and stop send instructions 12 and 13 with column 0 of ArrGear.
+    ''' </summary>
+    Private Sub Bt_SetGearStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_SetGearStart.Click
+
+        TrmCntInstr = 1
+        TrmNumInstr = 12
+        TrmArrClm = 0
+
+        Call SendInstruct(TrmNumInstr, TrmCntInstr, ArrGear, TrmArrClm)
+    End Sub
+    Private Sub Bt_SetGearStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_SetGearStop.Click
+
+        TrmCntInstr = 1
+        TrmNumInstr = 13
+        TrmArrClm = 0
+
+        Call SendInstruct(TrmNumInstr, TrmCntInstr, ArrGear, TrmArrClm)
+    End Sub
+
+    Private Sub BT_Set0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Set0.Click
+        TrmCntInstr = 2
+        TrmNumInstr = 17
+        ' CByte throws OverflowException unless M_TPS is within 0 to 255.
+        ArrSend(0) = CByte(M_TPS)
+        Call SendInstruct3(TrmNumInstr, TrmCntInstr, ArrSend)
+    End Sub
+    Private Sub BT_Set100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_Set100.Click
+        TrmCntInstr = 2
+        TrmNumInstr = 18
+        TrmArrClm = 0
+        ArrSend(0) = CByte(M_TPS)
+        Call SendInstruct2(TrmNumInstr, TrmCntInstr, ArrSend)
+    End Sub
+
+    ''' <summary>
+    ''' Each setting handler below edits only the ArrGear column chosen by StpPntr, so StpPntr must
+    ''' point at the intended column before the control changes.
+    ''' </summary>
+    Private Sub CheckBox16S_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox16S.CheckedChanged
+
+        Data = ArrGear(2, StpPntr)
+        ' Indeterminate converts to True just like Checked, since only Unchecked is zero.
+        Bit = CType(CheckBox16S.CheckState, Boolean)
+        Data = TransferBit7(Data, Bit)
+        ArrGear(2, StpPntr) = CByte(Data)
+
+    End Sub
+    Private Sub CheckBox18S_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox18S.CheckedChanged
+
+        Data = ArrGear(14, StpPntr)
+        Bit = CType(CheckBox18S.CheckState, Boolean)
+        Data = TransferBit1(Data, Bit)
+        ArrGear(14, StpPntr) = CByte(Data)
+    End Sub
+
+    Private Sub NumericUpDown04S_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown04S.ValueChanged
+        ' The value is kept as two bytes, rows 10 and 11, from IntegerToByteL and IntegerToByteH.
+        Data2 = CInt(NumericUpDown04S.Value)
+        ArrGear(10, StpPntr) = IntegerToByteL(Data2)
+        ArrGear(11, StpPntr) = IntegerToByteH(Data2)
+    End Sub
+    Private Sub NumericUpDown01P_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Pump_AccuPressSet_Min.ValueChanged
+        Data2 = CInt(NUD_Pump_AccuPressSet_Min.Value)
+        ' CByte throws OverflowException for values outside 0 to 255; the control's range must
+        ' stay inside it.
+        ArrGear(15, StpPntr) = CByte(Data2)
+    End Sub
+    Private Sub NumericUpDown02P_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Pump_AccuPressSet_Max.ValueChanged
+        Data2 = CInt(NUD_Pump_AccuPressSet_Max.Value)
+        ArrGear(16, StpPntr) = CByte(Data2)
+    End Sub
+
+    Private Sub NUD_Pump_PressSensVoltSet_Min_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Pump_PressSensVoltSet_Min.ValueChanged                        ' Pressure sensor signal voltage at min pressure, * 10
+        ' Decimal halves round to even here, so 0.25 V gives 2, not 3, and anything above 25.5 V
+        ' overflows CByte.
+        Data2 = CInt(NUD_Pump_PressSensVoltSet_Min.Value * 10)
+        ArrGear(17, StpPntr) = CByte(Data2)
+    End Sub
+    Private Sub NUD_Pump_PressSensVoltSet_Max_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Pump_PressSensVoltSet_Max.ValueChanged                   ' Pressure sensor signal voltage at max pressure, * 10
+        Data2 = CInt(NUD_Pump_PressSensVoltSet_Max.Value * 10)
+        ArrGear(18, StpPntr) = CByte(Data2)
+    End Sub
+    Private Sub NUD_Pump_PressSensVoltSet_MaxBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Pump_PressSensVoltSet_MaxBar.ValueChanged           ' Maximum pressure reached
+        Data2 = CInt(NUD_Pump_PressSensVoltSet_MaxBar.Value)
+        ' Stored without scaling, so the pressure must be a whole number from 0 to 255.
+        ArrGear(19, StpPntr) = CByte(Data2)
+    End Sub
+
+    ''' <summary>
+    ''' Updates the label of the checked radio button, then sends all ten labels, so every label
+    ''' must always hold an integer.
+    ''' </summary>
+    Private Sub HScrollBar2_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar2.Scroll
+        If RadioButton5.Checked = True Then
+            Label121.Text = CStr(HScrollBar2.Value)
+        ElseIf RadioButton6.Checked = True Then
+            Label122.Text = CStr(HScrollBar2.Value)
+        ElseIf RadioButton7.Checked = True Then
+            Label123.Text = CStr(HScrollBar2.Value)
+        ElseIf RadioButton8.Checked = True Then
+            Label124.Text = CStr(HScrollBar2.Value)
+        ElseIf RadioButton9.Checked = True Then
+            Label125.Text = CStr(HScrollBar2.Value)
+        ElseIf RadioButton10.Checked = True Then
+            Label126.Text = CStr(HScrollBar2.Value)
+        ElseIf RadioButton11.Checked = True Then
+            Label127.Text = CStr(HScrollBar2.Value)
+        ElseIf RadioButton12.Checked = True Then
+            Label128.Text = CStr(HScrollBar2.Value)
+        ElseIf RadioButton13.Checked = True Then
+            Label129.Text = CStr(HScrollBar2.Value)
+        ElseIf RadioButton14.Checked = True Then
+            Label130.Text = CStr(HScrollBar2.Value)
+
+        End If
+
+        TrmCntInstr = 20
+        TrmNumInstr = 20
+        TrmArrClm = 0
+
+        ' The wire order differs from the radio button order: 128, 123, 122, 121, 126, 125, 124,
+        ' 127, 129, each as a low byte then a high byte in ArrSend(0) to ArrSend(17).
+        Data2 = CInt(Label128.Text)
+        ArrSend(0) = IntegerToByteL(Data2)
+        ArrSend(1) = IntegerToByteH(Data2)
+        Data2 = CInt(Label123.Text)
+        ArrSend(2) = IntegerToByteL(Data2)
+        ArrSend(3) = IntegerToByteH(Data2)
+        Data2 = CInt(Label122.Text)
+        ArrSend(4) = IntegerToByteL(Data2)
+        ArrSend(5) = IntegerToByteH(Data2)
+        Data2 = CInt(Label121.Text)
+        ArrSend(6) = IntegerToByteL(Data2)
+        ArrSend(7) = IntegerToByteH(Data2)
+        Data2 = CInt(Label126.Text)
+        ArrSend(8) = IntegerToByteL(Data2)
+        ArrSend(9) = IntegerToByteH(Data2)
+        Data2 = CInt(Label125.Text)
+        ArrSend(10) = IntegerToByteL(Data2)
+        ArrSend(11) = IntegerToByteH(Data2)
+        Data2 = CInt(Label124.Text)
+        ArrSend(12) = IntegerToByteL(Data2)
+        ArrSend(13) = IntegerToByteH(Data2)
+        Data2 = CInt(Label127.Text)
+        ArrSend(14) = IntegerToByteL(Data2)
+        ArrSend(15) = IntegerToByteH(Data2)
+        Data2 = CInt(Label129.Text)
+        ArrSend(16) = IntegerToByteL(Data2)
+        ArrSend(17) = IntegerToByteH(Data2)
+
+        ' Label130 goes as one byte, so its value must stay within 0 to 255 or CByte throws.
+        Data2 = CInt(Label130.Text)
+        ArrSend(18) = CByte(Data2)
+
+
+        Call SendInstruct2(TrmNumInstr, TrmCntInstr, ArrSend)
+
+        ' After the label block goes out as instruction 20, instruction 19 sends ArrGear column 0.
+        TrmCntInstr = 2
+        TrmNumInstr = 19
+        TrmArrClm = 0
+
+        Call SendInstruct(TrmNumInstr, TrmCntInstr, ArrGear, TrmArrClm)
+
+    End Sub
+
+    ''' <summary>
+    ''' CheckedChanged fires on both the button losing the check and the one gaining it, so the
+    ''' scroll bar briefly takes the old label's value before the new one.
+    ''' </summary>
+    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
+        value = CInt(Label121.Text)
+        ' Setting Value in code does not raise Scroll, so switching buttons sends nothing; a label
+        ' outside the bar's Minimum to Maximum throws ArgumentOutOfRangeException.
+        HScrollBar2.Value = value
+    End Sub
+    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
+        value = CInt(Label122.Text)
+        HScrollBar2.Value = value
+    End Sub
+    Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
+        value = CInt(Label123.Text)
+        HScrollBar2.Value = value
+    End Sub
+    Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.CheckedChanged
+        value = CInt(Label124.Text)
+        HScrollBar2.Value = value
+    End Sub
+    Private Sub RadioButton9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.CheckedChanged
+        value = CInt(Label125.Text)
+        HScrollBar2.Value = value
+    End Sub
+    Private Sub RadioButton10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.CheckedChanged
+        value = CInt(Label126.Text)
+        HScrollBar2.Value = value
+    End Sub
+    Private Sub RadioButton11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.CheckedChanged
+        value = CInt(Label127.Text)
+        HScrollBar2.Value = value
+    End Sub
+    Private Sub RadioButton12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton12.CheckedChanged
+        value = CInt(Label128.Text)
+        HScrollBar2.Value = value
+    End Sub
+    Private Sub RadioButton13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton13.CheckedChanged
+        value = CInt(Label129.Text)
+        HScrollBar2.Value = value
+    End Sub
+    Private Sub RadioButton14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton14.CheckedChanged
+        value = CInt(Label130.Text)
+        HScrollBar2.Value = value
+    End Sub
+
+    ''' <summary>
+    ''' Refresh forces an immediate repaint, so the pointer follows the bar while it is dragged.
+    ''' </summary>
+    Private Sub HScrollBar3_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar3.Scroll
+        test1 = HScrollBar3.Value
+        P_GearView.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Draws three concentric circles, two segmented bands and a red pointer, all centred on (130,
+    ''' 130) in panel pixels.
+    ''' </summary>
+    Private Sub P_GearView_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles P_GearView.Paint
+        Dim axT As Double, ayT As Double
+        Dim axTmp As Double, ayTmp As Double
+        Dim bxT As Double, byT As Double
+        Dim cxT As Double, cyT As Double
+        Dim x0, y0 As Integer
+        x0 = 130
+        y0 = 130
+        Dim PenRed As Pen
+        Dim PenBlk As Pen
+        Dim AnPnt() As Point
+        Dim w0X As Integer = 200
+        Dim w0Y As Integer = 200
+
+        Dim w1 As Integer = 216
+        Dim w2 As Integer = 216
+
+        Dim w3 As Integer = 232
+        Dim w4 As Integer = 232
+
+        Dim w4X, w5Y As Integer
+        Dim xa, ya As Integer
+
+        Dim MoveYS As Double, MoveXS As Double
+
+        ' Draw Outer Circle
+        w4X = CInt(x0 - w0X / 2)
+        ' Diameters 200, 216 and 232 give radii 100, 108 and 116; the bands below fill the gaps
+        ' between them.
+        w5Y = CInt(y0 - w0Y / 2)
+        e.Graphics.DrawEllipse(System.Drawing.Pens.Black, w4X, w5Y, w0X, w0Y)
+
+        'Draw Inner Circle
+        w4X = CInt(x0 - w1 / 2)
+        w5Y = CInt(y0 - w2 / 2)
+        e.Graphics.DrawEllipse(System.Drawing.Pens.Black, w4X, w5Y, w1, w2)
+
+        '--------------------------------
+        w4X = CInt(x0 - w3 / 2)
+        w5Y = CInt(y0 - w4 / 2)
+        e.Graphics.DrawEllipse(System.Drawing.Pens.Blue, w4X, w5Y, w3, w4)
+        '-----------------------------
+
+        w4X = CInt(x0 - (w0X / 2) - 4)
+        ' The arc box is the 200 circle grown by xa = 8 and shifted by 4 = xa / 2: x = 130 - 100 -
+        ' 4 = 26, size 208, radius 104, centre still 130. The 8 px pen then covers radii 100 to
+        ' 108. Changing a diameter means changing the 4 as well.
+        w5Y = CInt(y0 - (w0Y / 2) - 4)
+
+        xa = CInt((w1 - w0X) / 2)
+        ya = CInt((w2 - w0Y) / 2)
+        PenRed = New Pen(Color.Black, 8.0F)
+        '-------------------1---------------------------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 0, 30)
+        '-------------------2------------------------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 45, 30)
+        '-------------------3--------------------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 90, 30)
+        '-------------------4-----------------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 135, 30)
+        '-------------------5-------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 180, 30)
+        '-------------------6--------------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 225, 30)
+        '-------------------7---------------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 270, 30)
+        '-------------------8------------------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 315, 30)
+        '-----------------------------------------
+
+        '------------------------------------------CIRCLE-------------
+        w4X = CInt(x0 - (w1 / 2) - 4)
+        ' Same scheme one ring out: x = 130 - 108 - 4 = 18, size 224, radius 112, pen covering
+        ' radii 108 to 116.
+        w5Y = CInt(y0 - (w2 / 2) - 4)
+
+        xa = CInt((w3 - w1) / 2)
+        ya = CInt((w4 - w2) / 2)
+        PenRed = New Pen(Color.Blue, 8.0F)
+        '-------------------1----------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 0, 30)
+        '-------------------2----------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 45, 30)
+        '-------------------3----------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 90, 30)
+        '-------------------4----------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 135, 30)
+        '-------------------5------------------
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 180, 30)
+        '-------------------6
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 225, 30)
+        '-------------------7
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 270, 30)
+        '-------------------8
+        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 315, 30)
+
+        '-----------------------
+        axT = w0X / 2 - 4
+        ' Pointer triangle relative to the centre: tip at (96, 0), just inside the radius 100
+        ' circle, and base corners at (80, -10) and (80, 10).
+        ayT = 0
+
+        bxT = w0X / 2 - 20
+        byT = -10
+
+        cxT = w0X / 2 - 20
+        cyT = 10
+
+        ' rotation angle
+        Dim Axis As Double
+        Axis = 0
+        ' Rotation in degrees. The screen y axis points down, so positive angles turn clockwise;
+        ' at 90 the tip lands at (0, 96), drawn at (130, 226).
+        Axis = test1
+
+        MoveXS = axT
+        MoveYS = ayT
+        axTmp = MoveXS * System.Math.Cos(Axis * Math.PI / 180) - MoveYS * System.Math.Sin(Axis * Math.PI / 180)
+        ayTmp = MoveXS * System.Math.Sin(Axis * Math.PI / 180) + MoveYS * System.Math.Cos(Axis * Math.PI / 180)
+        ' Each rotated corner is rounded to whole pixels before the centre offset is added.
+        axT = CInt(axTmp)
+        ayT = CInt(ayTmp)
+        'Draw first point
+        Dim pt1 As Point = New Point(CInt(axT + x0), CInt(ayT + y0))
+
+        MoveXS = bxT
+        MoveYS = byT
+        axTmp = MoveXS * System.Math.Cos(Axis * Math.PI / 180) - MoveYS * System.Math.Sin(Axis * Math.PI / 180)
+        ayTmp = MoveXS * System.Math.Sin(Axis * Math.PI / 180) + MoveYS * System.Math.Cos(Axis * Math.PI / 180)
+        bxT = CInt(axTmp)
+        byT = CInt(ayTmp)
+        'Draw Second Point
+        Dim pt2 As Point = New Point(CInt(bxT + x0), CInt(byT + y0))
+
+        MoveXS = cxT
+        MoveYS = cyT
+        axTmp = MoveXS * System.Math.Cos(Axis * Math.PI / 180) - MoveYS * System.Math.Sin(Axis * Math.PI / 180)
+        ayTmp = MoveXS * System.Math.Sin(Axis * Math.PI / 180) + MoveYS * System.Math.Cos(Axis * Math.PI / 180)
+        cxT = CInt(axTmp)
+        cyT = CInt(ayTmp)
+        'Draw Third Point
+        Dim pt3 As Point = New Point(CInt(cxT + x0), CInt(cyT + y0))
+
+        AnPnt = New Point() {pt1, pt2, pt3}
+        PenBlk = New Pen(Color.Red, 3.0F)
+        ' Fill Red Triangle
+        Dim brush00 As SolidBrush
+        brush00 = New SolidBrush(Color.Red)
+        e.Graphics.FillPolygon(brush00, AnPnt)
+    End Sub
+
+#End Region
+
+#Region " MANUAL TEST - UP BUTTON (Shift Rocker) "
+    ''' <summary>
+    ''' Pressing sends instruction 16 with column 0; release over the button (Click) or leaving it
+    ''' sends column 1.
+    ''' </summary>
+    Private Sub Bt_Udw1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Bt_Udw1.MouseDown
+
+        TrmCntInstr = 2
+        TrmNumInstr = 16
+        TrmArrClm = 0
+
+        Call SendInstruct(TrmNumInstr, TrmCntInstr, ArrGear, TrmArrClm)
+
+    End Sub
+    ''' <summary>
+    ''' MouseLeave fires whenever the pointer leaves, pressed or not, so column 1 goes out on every
+    ''' exit while the port is open.
+    ''' </summary>
+    Private Sub Bt_Udw1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_Udw1.MouseLeave
+        If SerialPort1.IsOpen = True Then
+            TrmCntInstr = 2
+            TrmNumInstr = 16
+            TrmArrClm = 1
+            Call SendInstruct(TrmNumInstr, TrmCntInstr, ArrGear, TrmArrClm)
+        End If
+    End Sub
+    ''' <summary>
+    ''' Click is raised only when the button is released over the control; a release elsewhere is
+    ''' covered by MouseLeave.
+    ''' </summary>
+    Private Sub Bt_Udw1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_Udw1.Click
+
+        TrmCntInstr = 2
+        TrmNumInstr = 16
+        TrmArrClm = 1
+
+        Call SendInstruct(TrmNumInstr, TrmCntInstr, ArrGear, TrmArrClm)
+    End Sub
+#End Region
+
+    ''' <summary>
+    ''' Shows the raw bar value and sends it as instruction 53.
+    ''' </summary>
+    Private Sub HScrollBar1_Scroll_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar1.Scroll
+        Label64.Text = CStr(HScrollBar1.Value)
+        TrmCntInstr = 3
+        TrmNumInstr = 53
+        TrmArrClm = 0
+
+        Data = HScrollBar1.Value
+        ' Low byte in ArrSend(0), high byte in ArrSend(1).
+        ArrSend(0) = IntegerToByteL(Data)
+        ArrSend(1) = IntegerToByteH(Data)
+        Call SendInstruct2(TrmNumInstr, TrmCntInstr, ArrSend)
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        ListBox1.Items.Clear()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Call SetShifting()
+    End Sub
+
+    Private Sub TBR_Rpm_InputRpm_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBR_Rpm_InputRpm.Scroll
+        Call RPM_Count()
+    End Sub
+
+    Private Sub TBR_Rpm_InputGear_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBR_Rpm_InputGear.Scroll
+        Call RPM_Count()
+    End Sub
+
+End Class

@@ -1,0 +1,50 @@
+Imports Microsoft.VisualBasic.PowerPacks
+Imports System.Resources
+Imports System.IO.File
+
+Partial Public Class main
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+
+#Region "Public Values"
+
+    Private M_TPS As Integer = 0
+    Dim a As Double = 0
+    ''' <summary>
+    ''' Gear and lever start nonzero, unlike the other fields.
+    ''' </summary>
+    Private M_GEAR As Integer = &H20
+    Private value As Integer = 0
+
+
+    Private Lever As Integer = &H80
+
+    Private Brake As Boolean = False
+    Private ComStart As Boolean = False
+    Private LeverShape As Boolean = False
+    Private M_Voltage As Integer = 0
+
+
+#End Region
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Finally makes the base form dispose even if disposing the components throws.
+        Try
+            ' components stays Nothing when the designer adds none, and finalizer calls (disposing
+            ' False) skip it.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+End Class
