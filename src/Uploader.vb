@@ -1,5 +1,4 @@
 Imports System.IO.Ports
-Imports System.Text.Encoding
 Imports System.IO
 Imports System.Convert
 

@@ -463,4 +463,78 @@ Partial Public Class main
         Call RPM_Count()
     End Sub
 
+#Region " RPM "
+    ''' <summary>
+    ''' Shows the ratios of the RPM page (gear: output / input teeth, final drive: gear / pinion, total:
+    ''' gear ratio times the final drive chosen by the gear's A or B button) and stores the page in
+    ''' ArrGear column 21 at the rows SetSetup reads. Does nothing while SetSetup fills the page.
+    ''' </summary>
+    Sub RPM_Count()
+        Dim Inputs() As NumericUpDown = {NUD_Rpm_GearRatio_1_Input, NUD_Rpm_GearRatio_2_Input, NUD_Rpm_GearRatio_3_Input, NUD_Rpm_GearRatio_4_Input, NUD_Rpm_GearRatio_5_Input, NUD_Rpm_GearRatio_6_Input, NUD_Rpm_GearRatio_7_Input}
+        Dim Outputs() As NumericUpDown = {NUD_Rpm_GearRatio_1_Output, NUD_Rpm_GearRatio_2_Output, NUD_Rpm_GearRatio_3_Output, NUD_Rpm_GearRatio_4_Output, NUD_Rpm_GearRatio_5_Output, NUD_Rpm_GearRatio_6_Output, NUD_Rpm_GearRatio_7_Output}
+        Dim ButtonsA() As RadioButton = {RBN_Rpm_GearRatio_1_A, RBN_Rpm_GearRatio_2_A, RBN_Rpm_GearRatio_3_A, RBN_Rpm_GearRatio_4_A, RBN_Rpm_GearRatio_5_A, RBN_Rpm_GearRatio_6_A, RBN_Rpm_GearRatio_7_A}
+        Dim Ratios() As Label = {LBL_Rpm_GearRatio_1_Ratio, LBL_Rpm_GearRatio_2_Ratio, LBL_Rpm_GearRatio_3_Ratio, LBL_Rpm_GearRatio_4_Ratio, LBL_Rpm_GearRatio_5_Ratio, LBL_Rpm_GearRatio_6_Ratio, LBL_Rpm_GearRatio_7_Ratio}
+        Dim Totals() As Label = {LBL_Rpm_GearRatio_1_Total, LBL_Rpm_GearRatio_2_Total, LBL_Rpm_GearRatio_3_Total, LBL_Rpm_GearRatio_4_Total, LBL_Rpm_GearRatio_5_Total, LBL_Rpm_GearRatio_6_Total, LBL_Rpm_GearRatio_7_Total}
+        Dim FinalA, FinalB, Ratio As Double
+        Dim Gear, Flags As Integer
+
+        If RPMsetupDisable Then Exit Sub
+
+        FinalA = NUD_Rpm_FinalDrive_A_Gear.Value / NUD_Rpm_FinalDrive_A_Pinion.Value
+        FinalB = NUD_Rpm_FinalDrive_B_Gear.Value / NUD_Rpm_FinalDrive_B_Pinion.Value
+        LBL_Rpm_FinalDrive_A_Ratio.Text = "Ratio = " & Format(FinalA, "0.000")
+        LBL_Rpm_FinalDrive_B_Ratio.Text = "Ratio = " & Format(FinalB, "0.000")
+
+        ' Row 8 bit 0 to bit 6: option A of gears 1 to 7.
+        Flags = ArrGear(8, 21) And &H80
+        For Gear = 0 To 6
+            Ratio = Outputs(Gear).Value / Inputs(Gear).Value
+            Ratios(Gear).Text = "Ratio = " & Format(Ratio, "0.000")
+            If ButtonsA(Gear).Checked Then
+                Flags = Flags Or (1 << Gear)
+                Totals(Gear).Text = "Total = " & Format(Ratio * FinalA, "0.000")
+            Else
+                Totals(Gear).Text = "Total = " & Format(Ratio * FinalB, "0.000")
+            End If
+            ArrGear(11 + Gear, 21) = Inputs(Gear).Value
+            ArrGear(21 + Gear, 21) = Outputs(Gear).Value
+        Next
+        ArrGear(8, 21) = Flags
+
+        Flags = TransferBit0(ArrGear(1, 21), CBX_Rpm_PaddleIgnotationActive.Checked)
+        Flags = TransferBit1(Flags, CBX_Rpm_RPMDownshiftLimiterActive.Checked)
+        Flags = TransferBit2(Flags, CBX_Rpm_AutomaticDownshiftActive.Checked)
+        Flags = TransferBit3(Flags, CBX_Rpm_AutomaticUpshiftActive.Checked)
+        ArrGear(1, 21) = Flags
+
+        ArrGear(2, 21) = IntegerToByteL(NUD_Rpm_Time.Value)
+        ArrGear(3, 21) = IntegerToByteH(NUD_Rpm_Time.Value)
+        ArrGear(4, 21) = IntegerToByteL(NUD_Rpm_LimitOnDownshift.Value)
+        ArrGear(5, 21) = IntegerToByteH(NUD_Rpm_LimitOnDownshift.Value)
+        ArrGear(6, 21) = IntegerToByteL(NUD_Rpm_LimitOnUpshift.Value)
+        ArrGear(7, 21) = IntegerToByteH(NUD_Rpm_LimitOnUpshift.Value)
+
+        ArrGear(10, 21) = NUD_Rpm_FinalDrive_A_Gear.Value
+        ArrGear(29, 21) = NUD_Rpm_FinalDrive_B_Gear.Value
+        ArrGear(30, 21) = NUD_Rpm_FinalDrive_A_Pinion.Value
+        ArrGear(31, 21) = NUD_Rpm_FinalDrive_B_Pinion.Value
+    End Sub
+
+    Private Sub NumericUpDown_Change(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Call RPM_Count()
+    End Sub
+
+    Private Sub RadioButton_Change(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Call RPM_Count()
+    End Sub
+
+    Private Sub CheckBox_Change(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Call RPM_Count()
+    End Sub
+
+    Private Sub RPM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RPM.Click
+        Call RPM_Count()
+    End Sub
+#End Region
+
 End Class

@@ -30,6 +30,15 @@ Partial Public Class main
 
     Public Sub New()
         InitializeComponent()
+        ' Mono draws a right-aligned NumericUpDown's number under its spin buttons.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then AlignNumbersLeft(Me)
+    End Sub
+
+    Private Sub AlignNumbersLeft(ByVal parent As Control)
+        For Each child As Control In parent.Controls
+            If TypeOf child Is NumericUpDown Then CType(child, NumericUpDown).TextAlign = HorizontalAlignment.Left
+            AlignNumbersLeft(child)
+        Next
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -1108,6 +1108,7 @@ Partial Class main
         Me.TextBox1.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox1.Size = New System.Drawing.Size(696, 102)
         Me.TextBox1.TabIndex = 53
+        Me.TextBox1.WordWrap = False
         '
         'Bar1
         '

@@ -317,45 +317,45 @@ Partial Public Class main
             ' Index 8 holds one bit per gear, bit 0 to bit 6 for gears 1 to 7. A set bit selects
             ' option A and a clear bit selects option B.
             If StatusBit0(ArrGear(8, 21)) Then
-                RBN_Rpm_GearRatio_1_A.Select()
+                RBN_Rpm_GearRatio_1_A.Checked = True
             Else
-                RBN_Rpm_GearRatio_1_B.Select()
+                RBN_Rpm_GearRatio_1_B.Checked = True
             End If
 
             If StatusBit1(ArrGear(8, 21)) Then
-                RBN_Rpm_GearRatio_2_A.Select()
+                RBN_Rpm_GearRatio_2_A.Checked = True
             Else
-                RBN_Rpm_GearRatio_2_B.Select()
+                RBN_Rpm_GearRatio_2_B.Checked = True
             End If
 
             If StatusBit2(ArrGear(8, 21)) Then
-                RBN_Rpm_GearRatio_3_A.Select()
+                RBN_Rpm_GearRatio_3_A.Checked = True
             Else
-                RBN_Rpm_GearRatio_3_B.Select()
+                RBN_Rpm_GearRatio_3_B.Checked = True
             End If
 
             If StatusBit3(ArrGear(8, 21)) Then
-                RBN_Rpm_GearRatio_4_A.Select()
+                RBN_Rpm_GearRatio_4_A.Checked = True
             Else
-                RBN_Rpm_GearRatio_4_B.Select()
+                RBN_Rpm_GearRatio_4_B.Checked = True
             End If
 
             If StatusBit4(ArrGear(8, 21)) Then
-                RBN_Rpm_GearRatio_5_A.Select()
+                RBN_Rpm_GearRatio_5_A.Checked = True
             Else
-                RBN_Rpm_GearRatio_5_B.Select()
+                RBN_Rpm_GearRatio_5_B.Checked = True
             End If
 
             If StatusBit5(ArrGear(8, 21)) Then
-                RBN_Rpm_GearRatio_6_A.Select()
+                RBN_Rpm_GearRatio_6_A.Checked = True
             Else
-                RBN_Rpm_GearRatio_6_B.Select()
+                RBN_Rpm_GearRatio_6_B.Checked = True
             End If
 
             If StatusBit6(ArrGear(8, 21)) Then
-                RBN_Rpm_GearRatio_7_A.Select()
+                RBN_Rpm_GearRatio_7_A.Checked = True
             Else
-                RBN_Rpm_GearRatio_7_B.Select()
+                RBN_Rpm_GearRatio_7_B.Checked = True
             End If
 
             ' Input values sit at indexes 11 to 17 and output values at indexes 21 to 27, one per
@@ -442,8 +442,7 @@ Partial Public Class main
 
         Data = 0
         Data2 = TextBox1.GetFirstCharIndexFromLine(i)
-        TextBox1.Select(Data, Data2 - 1 - Data)
-        Txt = TextBox1.SelectedText
+        Txt = TextBox1.Text.Substring(Data, Data2 - 1 - Data)
         Txt.Trim()
         Data = Data2
         i = i + 1
@@ -455,8 +454,7 @@ Partial Public Class main
 
         'Map version 001
         Data2 = TextBox1.GetFirstCharIndexFromLine(i)
-        TextBox1.Select(Data, Data2 - Data)
-        Txt = TextBox1.SelectedText
+        Txt = TextBox1.Text.Substring(Data, Data2 - Data)
         ' "Map version " is 12 characters long, so characters 12 to 14 are the version digits, for
         ' example "001" giving 1.
         Txt = Txt.Substring(12, 3)
@@ -468,8 +466,7 @@ Partial Public Class main
         Select Case Data3
             Case 1
                 Data2 = TextBox1.GetFirstCharIndexFromLine(i)
-                TextBox1.Select(Data, Data2 - Data)
-                Txt = TextBox1.SelectedText
+                Txt = TextBox1.Text.Substring(Data, Data2 - Data)
                 Cnt = CInt(Txt)
                 Data = Data2
                 i = i + 1
@@ -477,8 +474,7 @@ Partial Public Class main
 
                     X = 0
                     Data2 = TextBox1.GetFirstCharIndexFromLine(i)
-                    TextBox1.Select(Data, Data2 - Data)
-                    Txt = TextBox1.SelectedText
+                    Txt = TextBox1.Text.Substring(Data, Data2 - Data)
                     Txt.Trim()
                     DataNumberTxt = String.Empty
                     ' Stops before the trailing CR LF. Each non-digit character, normally ";",
@@ -608,7 +604,7 @@ Partial Public Class main
         For Each GPanel As Panel In RPM.Controls.OfType(Of Panel)()
 
             For Each NUD As NumericUpDown In GPanel.Controls.OfType(Of NumericUpDown)()
-                AddHandler NUD.Click, AddressOf NumericUpDown_Change
+                AddHandler NUD.ValueChanged, AddressOf NumericUpDown_Change
             Next
 
             For Each RBN As RadioButton In GPanel.Controls.OfType(Of RadioButton)()
@@ -618,7 +614,7 @@ Partial Public Class main
 
         'Control eventes
         For Each NUD As NumericUpDown In RPM.Controls.OfType(Of NumericUpDown)()
-            AddHandler NUD.Click, AddressOf RPM_Count
+            AddHandler NUD.ValueChanged, AddressOf RPM_Count
         Next
 
         ' add the handler to each checkbox
