@@ -332,9 +332,10 @@ Partial Public Class main
         ListBox2.Items.Add(Def.ArrSend(0))
     End Sub
 
-    Private Sub ToolStripComboBox1_Click(sender As Object, e As EventArgs) Handles Set_Com.Click
+    Private Sub ToolStripComboBox1_Click(sender As Object, e As EventArgs) Handles Set_Com.Click, Set_Com.MouseEnter
         Dim Port As String
         ' The list is cleared and refilled on every click, so it shows only the ports present now.
+        ' Mono raises no Click here, so the list is also refilled when the mouse comes over it.
         Set_Com.Items.Clear()
         For Each Port In My.Computer.Ports.SerialPortNames 'Review serial ports and fill in the combobox
             Set_Com.Items.Add(Port)
@@ -394,6 +395,9 @@ Partial Public Class main
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Dim Cnt As Integer = 0
         Dim temp1 As Double = 0
+
+        ' Mono never raises DataReceived, so the waiting bytes are taken here.
+        If OnMono Then SerialPort1_DataReceived(SerialPort1, Nothing)
 
         ' &HFF means no instruction is pending. It is reset after one send, so each request goes
         ' out once.

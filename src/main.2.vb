@@ -28,10 +28,16 @@ Partial Public Class main
 
 #End Region
 
+    Private ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+
     Public Sub New()
         InitializeComponent()
-        ' Mono draws a right-aligned NumericUpDown's number under its spin buttons.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then AlignNumbersLeft(Me)
+        ' Mono draws a right-aligned NumericUpDown's number under its spin buttons, and gives the
+        ' status strip an 11-point font where Windows has 9.
+        If OnMono Then
+            AlignNumbersLeft(Me)
+            StatusStrip1.Font = New Font(StatusStrip1.Font.FontFamily, 9.0!)
+        End If
     End Sub
 
     Private Sub AlignNumbersLeft(ByVal parent As Control)

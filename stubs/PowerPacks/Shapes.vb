@@ -14,9 +14,12 @@ Public MustInherit Class Shape
 
     Friend MustOverride Sub Draw(ByVal g As Graphics)
 
-    ''' <summary>Asks the parent of the container to repaint, after a property has changed.</summary>
+    ''' <summary>The area the shape covers, in its container's coordinates.</summary>
+    Friend MustOverride ReadOnly Property Area As Rectangle
+
+    ''' <summary>Asks the parent of the container to repaint the shape's area alone.</summary>
     Protected Sub Repaint()
-        If Container IsNot Nothing Then Container.RepaintShapes()
+        If Container IsNot Nothing Then Container.RepaintArea(Area)
     End Sub
 End Class
 
@@ -33,7 +36,7 @@ Public MustInherit Class SimpleShape
             Return mLocation
         End Get
         Set(ByVal value As Point)
-            If value <> mLocation Then mLocation = value : Repaint()
+            If value <> mLocation Then Repaint() : mLocation = value : Repaint()
         End Set
     End Property
 
@@ -42,7 +45,7 @@ Public MustInherit Class SimpleShape
             Return mSize
         End Get
         Set(ByVal value As Size)
-            If value <> mSize Then mSize = value : Repaint()
+            If value <> mSize Then Repaint() : mSize = value : Repaint()
         End Set
     End Property
 
@@ -67,6 +70,12 @@ Public MustInherit Class SimpleShape
     Protected ReadOnly Property Bounds As Rectangle
         Get
             Return New Rectangle(mLocation, mSize)
+        End Get
+    End Property
+
+    Friend Overrides ReadOnly Property Area As Rectangle
+        Get
+            Return New Rectangle(mLocation.X, mLocation.Y, mSize.Width + 1, mSize.Height + 1)
         End Get
     End Property
 End Class
@@ -108,6 +117,12 @@ Public Class LineShape
     Friend Overrides Sub Draw(ByVal g As Graphics)
         g.DrawLine(Pens.Black, X1, Y1, X2, Y2)
     End Sub
+
+    Friend Overrides ReadOnly Property Area As Rectangle
+        Get
+            Return Rectangle.FromLTRB(Math.Min(X1, X2), Math.Min(Y1, Y2), Math.Max(X1, X2) + 1, Math.Max(Y1, Y2) + 1)
+        End Get
+    End Property
 End Class
 
 Public Class ShapeCollection
@@ -128,7 +143,7 @@ Public Class ShapeCollection
     Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As Shape)
         item.Container = owner
         MyBase.InsertItem(index, item)
-        owner.RepaintShapes()
+        owner.RepaintArea(item.Area)
     End Sub
 End Class
 
@@ -144,8 +159,9 @@ Public Class ShapeContainer
         Visible = False
     End Sub
 
-    Friend Sub RepaintShapes()
-        If paintedParent IsNot Nothing Then paintedParent.Invalidate(Bounds)
+    Friend Sub RepaintArea(ByVal area As Rectangle)
+        area.Offset(Location)
+        If paintedParent IsNot Nothing Then paintedParent.Invalidate(area)
     End Sub
 
     Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
