@@ -3,7 +3,8 @@
 ' frames from its own state, as ../shared/device-protocol.md reads them off the program's code,
 ' streams status frames while asked to, and writes one line for each frame it takes.
 ' Usage: mono Device.exe [port], port /tmp/shiftbox-device by default, with the ptyfix library
-' from stubs/ptyfix in LD_PRELOAD so that Mono can open the pseudo-terminal.
+' from stubs/ptyfix in LD_PRELOAD so that Mono can open the pseudo-terminal. A line "map N" on
+' standard input turns the device's MODE switch to map N (0 = Map 1, 1 = Map 2).
 Module Device
     Const DeviceType As Integer = &H102
     Const FirmwareRow As Integer = 12
@@ -32,6 +33,8 @@ Module Device
         Dim lastStatus As DateTime = DateTime.Now
 
         FillMaps()
+        Dim modeSwitch As New Threading.Thread(AddressOf ReadModeSwitch) With {.IsBackground = True}
+        modeSwitch.Start()
         Port = New SerialPort(If(args.Length > 0, args(0), "/tmp/shiftbox-device"))
         Port.Open()
         Console.WriteLine("ready")
@@ -45,6 +48,14 @@ Module Device
                 lastStatus = DateTime.Now
             End If
             Threading.Thread.Sleep(5)
+        Loop
+    End Sub
+
+    Private Sub ReadModeSwitch()
+        Dim line As String = Console.ReadLine()
+        Do While line IsNot Nothing
+            If line.StartsWith("map ") Then SelectedMap = CInt(line.Substring(4)) And 1
+            line = Console.ReadLine()
         Loop
     End Sub
 
