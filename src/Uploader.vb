@@ -60,8 +60,7 @@ Public Class Uploader
         tmp2 = 0
         DH = 0
         tmp = TextBox1.GetFirstCharIndexFromLine(l)
-        TextBox1.Select(tmp2, tmp - 1 - tmp2)
-        Txt = TextBox1.SelectedText
+        Txt = TextBox1.Text.Substring(tmp2, tmp - 1 - tmp2)
         Txt.Trim()
         tmp2 = tmp
         l = l + 1
@@ -102,8 +101,7 @@ Public Class Uploader
                 DC = 0
                 DL = 0
                 tmp = TextBox1.GetFirstCharIndexFromLine(l)
-                TextBox1.Select(tmp2, tmp - 1 - tmp2)
-                Txt = TextBox1.SelectedText
+                Txt = TextBox1.Text.Substring(tmp2, tmp - 1 - tmp2)
                 Txt.Trim()
                 ArrUploader(AR_I, DC) = 0
                 Txt2 = Txt.Substring(DL, 2)
@@ -134,8 +132,7 @@ Public Class Uploader
                     DC = 0
                     DL = 0
                     tmp = TextBox1.GetFirstCharIndexFromLine(l)
-                    TextBox1.Select(tmp2, tmp - 1 - tmp2)
-                    Txt = TextBox1.SelectedText
+                    Txt = TextBox1.Text.Substring(tmp2, tmp - 1 - tmp2)
                     Txt.Trim()
                     ArrUploader(AR_I, DC) = 0
 
@@ -165,8 +162,7 @@ Public Class Uploader
                     DC = 0
                     DL = 0
                     tmp = TextBox1.GetFirstCharIndexFromLine(l)
-                    TextBox1.Select(tmp2, tmp - 1 - tmp2)
-                    Txt = TextBox1.SelectedText
+                    Txt = TextBox1.Text.Substring(tmp2, tmp - 1 - tmp2)
                     Txt.Trim()
                     ArrUploader(AR_I, DC) = 0
 

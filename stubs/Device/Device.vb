@@ -4,12 +4,16 @@
 ' streams status frames while asked to, and writes one line for each frame it takes.
 ' Usage: mono Device.exe [port], port /tmp/shiftbox-device by default, with the ptyfix library
 ' from stubs/ptyfix in LD_PRELOAD so that Mono can open the pseudo-terminal. A line "map N" on
-' standard input turns the device's MODE switch to map N (0 = Map 1, 1 = Map 2).
+' standard input turns the device's MODE switch to map N (0 = Map 1, 1 = Map 2). After 205 it is
+' in boot mode: it takes a firmware upload (instruction 252) page by page, and when the upload ends
+' it writes each segment it holds as "segment flash|eeprom header: data", in hex.
 Module Device
     Const DeviceType As Integer = &H102
     Const FirmwareRow As Integer = 12
     Const FirmwareVersion As Integer = 3
     Const SerialNumber As Integer = 123456
+    Const LoaderRow As Integer = 1
+    Const LoaderVersion As Integer = 2
 
     Private Port As SerialPort
     ' Two maps (Map 1, Map 2), columns 0 to 21 by rows 0 to 32; row 0 is not stored.
@@ -27,6 +31,9 @@ Module Device
     Private ExternalRelays As Integer = &H5
     Private InternalRelays As Integer = &H60
     Private ClutchBits As Integer = &H1B
+    Private Booting As Boolean
+    ' The segments of an upload: kind, header bytes and the bytes of the pages in order.
+    Private ReadOnly Segments As New List(Of Tuple(Of String, String, List(Of Byte)))
 
     Sub Main(ByVal args As String())
         Dim frame As New List(Of Byte)
@@ -124,8 +131,15 @@ Module Device
                 Send(instruction, {payload(0)})
             Case 204
                 Streaming = True
-            Case 205, 206
+            Case 205
                 Streaming = False
+                Booting = True
+            Case 206
+                Streaming = False
+            Case 252
+                If Booting Then Boot(payload)
+            Case 0
+                If Booting Then LeaveBoot()
             Case 19
                 Send(19, TestBytes)
             Case 20
@@ -143,6 +157,36 @@ Module Device
             Case 18
                 TpsFull = payload(0)
         End Select
+    End Sub
+
+    ''' <summary>Boot mode: identity, segment headers, flash pages of 64 bytes, EEPROM pages of 16.</summary>
+    Private Sub Boot(ByVal payload As Byte())
+        Dim page As Integer
+        Select Case payload(0)
+            Case 254
+                Send(252, {1, DeviceType And 255, DeviceType >> 8, FirmwareRow, FirmwareVersion, 0, 0,
+                           SerialNumber And 255, (SerialNumber >> 8) And 255, SerialNumber >> 16, LoaderRow, LoaderVersion})
+            Case 2
+                Send(252, {2})
+            Case 10, 20
+                Segments.Add(Tuple.Create(If(payload(0) = 10, "flash", "eeprom"), BitConverter.ToString(payload, 1, 3).Replace("-", ""), New List(Of Byte)))
+                Send(252, {payload(0) + 1, 0, 0})
+            Case 11, 21
+                page = payload(1) + payload(2) * 256
+                Segments.Last().Item3.AddRange(payload.Skip(4).Take(payload(3)))
+                Send(252, {payload(0), (page + 1) And 255, (page + 1) >> 8})
+            Case 255
+                LeaveBoot()
+        End Select
+    End Sub
+
+    Private Sub LeaveBoot()
+        Booting = False
+        For Each segment In Segments
+            Console.WriteLine("segment " & segment.Item1 & " " & segment.Item2 & ": " & BitConverter.ToString(segment.Item3.ToArray()).Replace("-", ""))
+        Next
+        Segments.Clear()
+        Send(251, {0})
     End Sub
 
     Private Function ColumnOf(ByVal column As Integer) As Integer()

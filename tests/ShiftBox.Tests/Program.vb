@@ -1,8 +1,13 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>Opens the main window as the program does, so its Load joins the page handlers.</summary>
+''' <summary>
+''' Opens the main window as the program does, so its Load joins the page handlers; the link state
+''' that an earlier test's window left in module COM starts over, as at a program start.
+''' </summary>
 Friend Module Program
     Function OpenMain() As main
+        COM.T_ComSendFlag = False
+        COM.T_ComSend = 0
         Dim form As New main()
         form.Show()
         Application.DoEvents()
@@ -30,25 +35,51 @@ Friend Module Program
     End Function
 
     ''' <summary>
-    ''' Runs the action while every message box or file dialog it opens is closed at once (a file
-    ''' dialog so answers Cancel); returns the messages shown.
+    ''' Runs the action while every window it opens, other than main, is handed to answer at each
+    ''' tick of a timer, so that no modal dialog waits for a person; after a minute they are closed.
+    ''' An answer that opens another modal window posts that step with BeginInvoke.
     ''' </summary>
-    Function Dismissing(ByVal action As Action) As List(Of String)
-        Dim shown As New List(Of String)
+    Sub Watching(ByVal action As Action, ByVal answer As Action(Of Form))
+        Dim deadline As DateTime = DateTime.Now.AddMinutes(1)
         Using watcher As New Timer With {.Interval = 20}
             AddHandler watcher.Tick,
                 Sub()
-                    For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                        If TypeOf open Is main Then Continue For
-                        Dim text As Reflection.FieldInfo = open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                        shown.Add(If(text Is Nothing, open.Text, CStr(text.GetValue(open))))
-                        open.Close()
+                    For Each open As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) Not TypeOf f Is main).ToList()
+                        If DateTime.Now > deadline Then open.Close() Else answer(open)
                     Next
                 End Sub
             watcher.Start()
             action()
         End Using
+    End Sub
+
+    ''' <summary>Runs the action, closing each message box or file dialog it opens (a file dialog so
+    ''' answers Cancel); returns the messages shown.</summary>
+    Function Dismissing(ByVal action As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Watching(action, Sub(open)
+                             shown.Add(MessageOf(open))
+                             open.Close()
+                         End Sub)
         Return shown
+    End Function
+
+    Function MessageOf(ByVal box As Form) As String
+        Dim text As Reflection.FieldInfo = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(text Is Nothing, box.Text, CStr(text.GetValue(box)))
+    End Function
+
+    ''' <summary>Answers an open-file dialog as a user does: types the path and presses Open.</summary>
+    Function ChooseFile(ByVal dialog As Form, ByVal path As String) As Boolean
+        Dim open As Button = AllControls(dialog).OfType(Of Button)().FirstOrDefault(Function(button) button.Text = "Open")
+        If open Is Nothing Then Return False
+        AllControls(dialog).OfType(Of ComboBox)().First(Function(box) box.GetType() Is GetType(ComboBox) AndAlso box.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+        open.PerformClick()
+        Return True
+    End Function
+
+    Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(child) {child}.Concat(AllControls(child)))
     End Function
 
     ''' <summary>Chooses the stand-in's port in the COM list as a user does, and waits for the map.</summary>
