@@ -139,7 +139,7 @@ Public Class DeviceTests
             Dim shown As List(Of String) = Dismissing(
                 Sub()
                     device.Unplug()
-                    WaitFor(Function() COM.T_ComSend > 200, 30)
+                    WaitFor(Function() COM.T_ComSend >= 200, 30)
                     WaitFor(Function() False, 1)
                 End Sub)
             Assert.Equal({"MCU not connected!"}, shown)

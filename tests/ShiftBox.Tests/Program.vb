@@ -8,6 +8,8 @@ Friend Module Program
     Function OpenMain() As main
         COM.T_ComSendFlag = False
         COM.T_ComSend = 0
+        COM.PrcsInstr = False
+        COM.RcvPntClm = 0
         Dim form As New main()
         form.Show()
         Application.DoEvents()
