@@ -157,7 +157,7 @@ Module COM
             RcvPntLine = 1
             RcvSync = 0
             RcvPntClm = 0
-            For RcvLen = 1 To 49
+            For RcvLen = 1 To 50
                 Cnt2 = RcvArr(0, RcvPntClm)
                 If Cnt2 <> 0 Then
                     RcvPntClm += 1

@@ -146,10 +146,10 @@ Partial Public Class main
                         ' Packs consecutive data rows while the summed lengths in column 1 are
                         ' below 64. It also stops at the last row.
                         Do While COM.ArrUploader(COM.UplAdrRow + COM.UplRowMem, 0) = 0
-                            rowStart += COM.ArrUploader(COM.UplAdrRow, 1)
+                            rowStart += COM.ArrUploader(COM.UplAdrRow + COM.UplRowMem, 1)
                             COM.UplRowMem += 1
                             rowNumb += 1
-                            If rowStart = 64 OrElse COM.UplAdrRow + COM.UplRowMem >= COM.ArrUploader(0, 0) Then
+                            If rowStart >= 64 OrElse COM.UplAdrRow + COM.UplRowMem >= COM.ArrUploader(0, 0) Then
                                 Exit Do
                             End If
                         Loop
@@ -255,12 +255,12 @@ Partial Public Class main
                         rowNumb = 0
                         COM.UplRowMem = 0
                         Do While COM.ArrUploader(COM.UplAdrRow + COM.UplRowMem, 0) = 0
-                            rowStart += COM.ArrUploader(COM.UplAdrRow + rowStep, 1)
+                            rowStart += COM.ArrUploader(COM.UplAdrRow + COM.UplRowMem, 1)
                             COM.UplRowMem += 1
                             rowNumb += 1
                             ' Each EEPROM packet stops at 16 bytes, where a flash packet stops at
                             ' 64.
-                            If rowStart = 16 OrElse COM.UplAdrRow + rowStep >= COM.ArrUploader(0, 0) Then
+                            If rowStart >= 16 OrElse COM.UplAdrRow + COM.UplRowMem >= COM.ArrUploader(0, 0) Then
                                 Exit Do
                             End If
                         Loop
@@ -354,7 +354,13 @@ Partial Public Class main
         End If
 
         SerialPort1.PortName = COM.ComPortName
-        SerialPort1.Open()
+        ' A listed port can be gone or taken by the time it is chosen.
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         COM.ComPortStatus = True
         ToolStripStatusLabel1.Text = COM.ComPortName
         ToolStripStatusLabel1.BackColor = Color.Lime
@@ -377,12 +383,14 @@ Partial Public Class main
     ''' </summary>
     Private Sub SerialPort1_DataReceived(sender As Object, e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Dim rByte As Integer = 0
+        Dim rData As Integer = 0
         If SerialPort1.IsOpen = True Then
             ' Only the bytes waiting at this moment are read. Later bytes raise another event.
             rByte = SerialPort1.BytesToRead
             Do While rByte > 0
-                Def.Data = SerialPort1.ReadByte()
-                COM.SciReceiver(Def.Data)
+                ' A local, because the UI thread uses Def.Data at the same time.
+                rData = SerialPort1.ReadByte()
+                COM.SciReceiver(rData)
                 rByte -= 1
             Loop
         End If

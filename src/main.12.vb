@@ -307,6 +307,7 @@ Partial Public Class main
         '-------------------8------------------
         e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 315, 30)
         '-----------------------------------------
+        PenRed.Dispose()
 
         '------------------------------------------CIRCLE-------------
         w4X = CInt(x0 - (w1 / 2) - 4)
@@ -387,6 +388,9 @@ Partial Public Class main
         Dim brush00 As SolidBrush
         brush00 = New SolidBrush(Color.Red)
         e.Graphics.FillPolygon(brush00, AnPnt)
+        PenRed.Dispose()
+        PenBlk.Dispose()
+        brush00.Dispose()
     End Sub
 
 #End Region

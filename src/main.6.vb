@@ -6,7 +6,7 @@ Partial Public Class main
 
     Sub SetSetup()
         Dim X As Double
-        Dim Y, BarOffset As Integer
+        Dim Y, BarOffset, GearSel As Integer
 
         ' Suppresses the RPM count event while the controls below are filled from the map, so
         ' RPM_Count runs only once, at the end.
@@ -147,6 +147,9 @@ Partial Public Class main
             ' Clamped before assignment so the value always stays in 1 to 9.
             If Data > 9 Then Data = 9
 
+            ' Clearing the gear list, here or in NumericUpDown03S_ValueChanged, drops the selection,
+            ' so it is kept first.
+            GearSel = ComboBox1.SelectedIndex
             NumericUpDown03S.Value = Data
 
             'Visualize the number of gears
@@ -213,7 +216,8 @@ Partial Public Class main
 
             ' Keeps the selection inside the rebuilt list. For example, with 3 gears and index 5
             ' selected, the index becomes 2.
-            If ComboBox1.SelectedIndex > Data - 1 Then ComboBox1.SelectedIndex = Data - 1
+            If GearSel > Data - 1 Then GearSel = Data - 1
+            ComboBox1.SelectedIndex = GearSel
 
             'Shifting comfort to disengaged Clutch & Solenoid valves
             SetShifting()
@@ -687,6 +691,9 @@ Partial Public Class main
         'Reverse
         g.FillRectangle(Red, PosX + 1, PosY + LeverMax + LvrWidth + 6 + 1, LvrWidth - 1, PasivX)
         g.DrawRectangle(Pens.Black, PosX, PosY + LeverMax + LvrWidth + 6, LvrWidth, LeverMax)
+        g.Dispose()
+        Red.Dispose()
+        White.Dispose()
 
         LeverShape = True
 

@@ -56,6 +56,7 @@ Public Class DeviceTests
             Connect(form)
             form.ComboBox2.SelectedIndex = map
             Assert.True(WaitFor(Function() form.ToolStripStatusLabel4.Text = ""))
+            form.ComboBox1.SelectedIndex = 2
             form.NumericUpDown02U.Value = 1234
             form.CheckBox03S.Checked = Not form.CheckBox03S.Checked
             Dim assist As Boolean = form.CheckBox03S.Checked
@@ -72,6 +73,7 @@ Public Class DeviceTests
             form.NUD_Rpm_GearRatio_3_Input.Value = 1
             form.Bt_Read.PerformClick()
             Assert.True(WaitFor(Function() form.NUD_Rpm_GearRatio_3_Input.Value = 77 AndAlso form.ToolStripStatusLabel4.Text = ""), "the map was not read")
+            Assert.Equal(2, form.ComboBox1.SelectedIndex)
             Assert.Equal(1234D, form.NumericUpDown02U.Value)
             Assert.Equal(assist, form.CheckBox03S.Checked)
             Assert.Equal(33D, form.NUD_Pump_AccuPressSet_Min.Value)
@@ -133,6 +135,10 @@ Public Class DeviceTests
     Public Sub MissingPortAndSilentDeviceAreReported()
         Using form As main = OpenMain()
             Assert.Equal({"Not selected COM port"}, Dismissing(Sub() form.Bt_Read.PerformClick()))
+            ' A port that was listed and then unplugged.
+            form.Set_Com.Items.Add("/dev/ttyUSB9")
+            Assert.Single(Dismissing(Sub() form.Set_Com.SelectedIndex = 0))
+            Assert.False(form.SerialPort1.IsOpen)
         End Using
         Using device As New DeviceLink(), form As main = OpenMain()
             Connect(form)

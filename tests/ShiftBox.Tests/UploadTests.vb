@@ -3,9 +3,9 @@ Public Class UploadTests
 
     Private Shared ReadOnly Sample As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sample.upg")
 
-    ''' <summary>The hex data lines that follow the segment header line starting with header.</summary>
-    Private Shared Function SegmentData(ByVal header As String) As String
-        Return String.Concat(IO.File.ReadAllLines(Sample).SkipWhile(Function(line) Not line.StartsWith(header)).Skip(1).TakeWhile(Function(line) Not line.Contains(":")))
+    ''' <summary>The hex data lines of file that follow the segment header line starting with header.</summary>
+    Private Shared Function SegmentData(ByVal file As String, ByVal header As String) As String
+        Return String.Concat(IO.File.ReadAllLines(file).SkipWhile(Function(line) Not line.StartsWith(header)).Skip(1).TakeWhile(Function(line) Not line.Contains(":")))
     End Function
 
     <Fact>
@@ -24,8 +24,15 @@ Public Class UploadTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub UploadSendsEverySegmentPageByPageAndTheDeviceIsIdentifiedAgain()
+    ''' <summary>The sample as it is, and with its last flash line cut to 8 bytes.</summary>
+    <Theory>
+    <InlineData(32)>
+    <InlineData(16)>
+    Public Sub UploadSendsEverySegmentPageByPageAndTheDeviceIsIdentifiedAgain(ByVal lastFlashLine As Integer)
+        Dim file As String = IO.Path.GetTempFileName()
+        Dim lines As String() = IO.File.ReadAllLines(Sample)
+        lines(7) = lines(7).Substring(0, lastFlashLine)
+        IO.File.WriteAllText(file, String.Join(vbCrLf, lines) & vbCrLf)
         Using device As New DeviceLink(), form As main = OpenMain()
             Connect(form)
             form.TabControl1.SelectedTab = form.Setup
@@ -35,7 +42,7 @@ Public Class UploadTests
                      Sub(open)
                          Dim uploader As Uploader = TryCast(open, Uploader)
                          If uploader Is Nothing Then
-                             If Not ChooseFile(open, Sample) Then seen.Add(MessageOf(open)) : open.Close()
+                             If Not ChooseFile(open, file) Then seen.Add(MessageOf(open)) : open.Close()
                          ElseIf Not started AndAlso uploader.OK_Button.Enabled Then
                              seen.AddRange({uploader.Label1.Text, uploader.Label2.Text, uploader.Label3.Text, uploader.Label4.Text})
                              started = True
@@ -48,8 +55,8 @@ Public Class UploadTests
             Assert.Equal({"Upload version: 12.4", "Do you really upload the device?", "MCU version: 12.3", "MCU serial: 123456",
                           "Uploading sucessfull 100% !"}, seen)
             Assert.True(WaitFor(Function() device.Count("segment") = 2 AndAlso device.Count("took 200") = 2))
-            Assert.Equal(1, device.Count("segment flash 000000: " & SegmentData("T:")))
-            Assert.Equal(1, device.Count("segment eeprom 000010: " & SegmentData("U:")))
+            Assert.Equal(1, device.Count("segment flash 000000: " & SegmentData(file, "T:")))
+            Assert.Equal(1, device.Count("segment eeprom 000010: " & SegmentData(file, "U:")))
             Assert.Equal({0, 1, 2, 0, 1, 2}, form.ListBox1.Items.Cast(Of Integer)())
             Assert.Equal("took 0", device.Taken().SkipWhile(Function(line) Not line.StartsWith("took 252 21 1 0")).ElementAt(1))
         End Using
