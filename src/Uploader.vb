@@ -42,28 +42,28 @@ Public Class Uploader
 
     Private Sub Decoder()
 
-        Dim AR_I As Integer
-        Dim DC As Integer
-        Dim DL As Integer
-        Dim DH As Integer
-        Dim tmp As Integer
-        Dim tmp2 As Integer
-        Dim l As Integer
+        Dim Row As Integer
+        Dim Column As Integer
+        Dim CharIndex As Integer
+        Dim ByteCount As Integer
+        Dim NextLineStart As Integer
+        Dim LineStart As Integer
+        Dim LineIndex As Integer
 
         '********************************************************************************************
 
-        l = 1
-        AR_I = 0
-        DC = 0
-        DL = 0
-        tmp = 0
-        tmp2 = 0
-        DH = 0
-        tmp = TextBox1.GetFirstCharIndexFromLine(l)
-        Txt = TextBox1.Text.Substring(tmp2, tmp - 1 - tmp2)
+        LineIndex = 1
+        Row = 0
+        Column = 0
+        CharIndex = 0
+        NextLineStart = 0
+        LineStart = 0
+        ByteCount = 0
+        NextLineStart = TextBox1.GetFirstCharIndexFromLine(LineIndex)
+        Txt = TextBox1.Text.Substring(LineStart, NextLineStart - 1 - LineStart)
         Txt.Trim()
-        tmp2 = tmp
-        l = l + 1
+        LineStart = NextLineStart
+        LineIndex = LineIndex + 1
 
         If Txt.Contains("V:") Then
 
@@ -78,118 +78,118 @@ Public Class Uploader
             Txt2 = Txt.Substring(8, 2)
             UploaderVer = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
 
-            ' GetFirstCharIndexFromLine returns -1 past the last line, so for N lines l ends at
-            ' N+1.
-            Do While tmp > -1
-                tmp = TextBox1.GetFirstCharIndexFromLine(l)
-                l = l + 1
+            ' GetFirstCharIndexFromLine returns -1 past the last line, so for N lines LineIndex ends
+            ' at N+1.
+            Do While NextLineStart > -1
+                NextLineStart = TextBox1.GetFirstCharIndexFromLine(LineIndex)
+                LineIndex = LineIndex + 1
             Loop
 
             ' Column 0 holds the kind: 0 data, 1 "T:", 2 "U:", 3 end marker.
-            ReDim ArrUploader(l + 10, 17)
+            ReDim ArrUploader(LineIndex + 10, 17)
             ' Record count N-2: the header and the last line are not decoded, because the last
             ' line has no following line to give its length.
-            ArrUploader(0, 0) = l - 3
-            AR_I = AR_I + 1
-            l = 1
-            tmp = TextBox1.GetFirstCharIndexFromLine(l)
-            tmp2 = tmp
-            l = l + 1
+            ArrUploader(0, 0) = LineIndex - 3
+            Row = Row + 1
+            LineIndex = 1
+            NextLineStart = TextBox1.GetFirstCharIndexFromLine(LineIndex)
+            LineStart = NextLineStart
+            LineIndex = LineIndex + 1
 
-            Do While AR_I <> ArrUploader(0, 0) + 1
+            Do While Row <> ArrUploader(0, 0) + 1
 
-                DC = 0
-                DL = 0
-                tmp = TextBox1.GetFirstCharIndexFromLine(l)
-                Txt = TextBox1.Text.Substring(tmp2, tmp - 1 - tmp2)
+                Column = 0
+                CharIndex = 0
+                NextLineStart = TextBox1.GetFirstCharIndexFromLine(LineIndex)
+                Txt = TextBox1.Text.Substring(LineStart, NextLineStart - 1 - LineStart)
                 Txt.Trim()
-                ArrUploader(AR_I, DC) = 0
-                Txt2 = Txt.Substring(DL, 2)
+                ArrUploader(Row, Column) = 0
+                Txt2 = Txt.Substring(CharIndex, 2)
 
                 ' A "T:" or "U:" line stores three hex bytes in columns 1-3 and then reads the
                 ' next line, which is checked again below.
                 If Txt.Contains("T:") Then
 
-                    ArrUploader(AR_I, DC) = 1
-                    DC = DC + 1
-                    DL = DL + 2
-                    Txt2 = Txt.Substring(DL, 2)
+                    ArrUploader(Row, Column) = 1
+                    Column = Column + 1
+                    CharIndex = CharIndex + 2
+                    Txt2 = Txt.Substring(CharIndex, 2)
                     Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(AR_I, DC) = Data3
-                    DC = DC + 1
-                    DL = DL + 2
-                    Txt2 = Txt.Substring(DL, 2)
+                    ArrUploader(Row, Column) = Data3
+                    Column = Column + 1
+                    CharIndex = CharIndex + 2
+                    Txt2 = Txt.Substring(CharIndex, 2)
                     Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(AR_I, DC) = Data3
-                    DC = DC + 1
-                    DL = DL + 2
-                    Txt2 = Txt.Substring(DL, 2)
+                    ArrUploader(Row, Column) = Data3
+                    Column = Column + 1
+                    CharIndex = CharIndex + 2
+                    Txt2 = Txt.Substring(CharIndex, 2)
                     Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(AR_I, DC) = Data3
-                    AR_I = AR_I + 1
-                    l = l + 1
-                    tmp2 = tmp
-                    DC = 0
-                    DL = 0
-                    tmp = TextBox1.GetFirstCharIndexFromLine(l)
-                    Txt = TextBox1.Text.Substring(tmp2, tmp - 1 - tmp2)
+                    ArrUploader(Row, Column) = Data3
+                    Row = Row + 1
+                    LineIndex = LineIndex + 1
+                    LineStart = NextLineStart
+                    Column = 0
+                    CharIndex = 0
+                    NextLineStart = TextBox1.GetFirstCharIndexFromLine(LineIndex)
+                    Txt = TextBox1.Text.Substring(LineStart, NextLineStart - 1 - LineStart)
                     Txt.Trim()
-                    ArrUploader(AR_I, DC) = 0
+                    ArrUploader(Row, Column) = 0
 
                 End If
 
                 If Txt.Contains("U:") Then
 
-                    ArrUploader(AR_I, DC) = 2
-                    DC = DC + 1
-                    DL = DL + 2
-                    Txt2 = Txt.Substring(DL, 2)
+                    ArrUploader(Row, Column) = 2
+                    Column = Column + 1
+                    CharIndex = CharIndex + 2
+                    Txt2 = Txt.Substring(CharIndex, 2)
                     Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(AR_I, DC) = Data3
-                    DC = DC + 1
-                    DL = DL + 2
-                    Txt2 = Txt.Substring(DL, 2)
+                    ArrUploader(Row, Column) = Data3
+                    Column = Column + 1
+                    CharIndex = CharIndex + 2
+                    Txt2 = Txt.Substring(CharIndex, 2)
                     Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(AR_I, DC) = Data3
-                    DC = DC + 1
-                    DL = DL + 2
-                    Txt2 = Txt.Substring(DL, 2)
+                    ArrUploader(Row, Column) = Data3
+                    Column = Column + 1
+                    CharIndex = CharIndex + 2
+                    Txt2 = Txt.Substring(CharIndex, 2)
                     Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(AR_I, DC) = Data3
-                    AR_I = AR_I + 1
-                    l = l + 1
-                    tmp2 = tmp
-                    DC = 0
-                    DL = 0
-                    tmp = TextBox1.GetFirstCharIndexFromLine(l)
-                    Txt = TextBox1.Text.Substring(tmp2, tmp - 1 - tmp2)
+                    ArrUploader(Row, Column) = Data3
+                    Row = Row + 1
+                    LineIndex = LineIndex + 1
+                    LineStart = NextLineStart
+                    Column = 0
+                    CharIndex = 0
+                    NextLineStart = TextBox1.GetFirstCharIndexFromLine(LineIndex)
+                    Txt = TextBox1.Text.Substring(LineStart, NextLineStart - 1 - LineStart)
                     Txt.Trim()
-                    ArrUploader(AR_I, DC) = 0
+                    ArrUploader(Row, Column) = 0
 
                 End If
 
-                DC = DC + 1
+                Column = Column + 1
                 ' Line length minus the two-character break, halved, gives the byte count; e.g. 6
                 ' hex chars plus CRLF give (8-2)/2 = 3.
-                ArrUploader(AR_I, DC) = (tmp - 2 - tmp2) / 2
-                DH = ArrUploader(AR_I, DC)
+                ArrUploader(Row, Column) = (NextLineStart - 2 - LineStart) / 2
+                ByteCount = ArrUploader(Row, Column)
 
                 ' Bytes go to columns 2..count+1, so column 17 caps a line at 16 bytes.
-                Do While DC < DH + 1
-                    DC = DC + 1
-                    Txt2 = Txt.Substring(DL, 2)
+                Do While Column < ByteCount + 1
+                    Column = Column + 1
+                    Txt2 = Txt.Substring(CharIndex, 2)
                     Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(AR_I, DC) = Data3
-                    DL = DL + 2
+                    ArrUploader(Row, Column) = Data3
+                    CharIndex = CharIndex + 2
                 Loop
 
-                tmp2 = tmp
-                l = l + 1
-                AR_I = AR_I + 1
+                LineStart = NextLineStart
+                LineIndex = LineIndex + 1
+                Row = Row + 1
 
             Loop
 
-            ArrUploader(AR_I, 0) = 3
+            ArrUploader(Row, 0) = 3
             Label1.Text = "Upload version: " & UploaderRow & "." & UploaderVer
 
             If UploaderRow > DeviceRow Then
