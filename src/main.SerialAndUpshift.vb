@@ -6,12 +6,11 @@ Partial Public Class main
         ' Handles every reply to instruction 252, the upload protocol. The sub-code is the next
         ' byte of the current receive slot, and later sub-codes reply to packets sent from the
         ' earlier ones.
-        Dim cntValue, rowStart, rowStep, rowNumb, clmStart As Integer
-        cntValue = 0
-        rowStart = 0
-        rowStep = 0
-        rowNumb = 0
-        clmStart = 0
+        Dim SendIndex, PacketLength, DataColumn, RowCount As Integer
+        SendIndex = 0
+        PacketLength = 0
+        DataColumn = 0
+        RowCount = 0
         COM.ExcPntLine += 1
         ' The argument passed in is overwritten here, so only the byte in the receive slot selects
         ' the branch.
@@ -118,8 +117,8 @@ Partial Public Class main
                 If COM.UplAdrRow > COM.ArrUploader(0, 0) Then
                     COM.TrmCntInstr = 2
                     COM.TrmNumInstr = 252
-                    cntValue = 0
-                    Def.ArrSend(cntValue) = 255
+                    SendIndex = 0
+                    Def.ArrSend(SendIndex) = 255
                     SendInstruct3(COM.TrmNumInstr, COM.TrmCntInstr, Def.ArrSend)
                     COM.UplStatusCnt = 0
                     COM.UplStatus = False
@@ -132,54 +131,54 @@ Partial Public Class main
                         ' one parameter.
                         COM.TrmCntInstr = 69
                         COM.TrmNumInstr = 252
-                        cntValue = 0
-                        Def.ArrSend(cntValue) = 11
-                        cntValue += 1
+                        SendIndex = 0
+                        Def.ArrSend(SendIndex) = 11
+                        SendIndex += 1
                         'Page
-                        Def.ArrSend(cntValue) = Def.Byte_L
-                        cntValue += 1
-                        Def.ArrSend(cntValue) = Def.Byte_H
-                        cntValue += 1
+                        Def.ArrSend(SendIndex) = Def.Byte_L
+                        SendIndex += 1
+                        Def.ArrSend(SendIndex) = Def.Byte_H
+                        SendIndex += 1
                         ' get value size row
-                        rowNumb = 0
+                        RowCount = 0
                         COM.UplRowMem = 0
                         ' Packs consecutive data rows while the summed lengths in column 1 are
                         ' below 64. It also stops at the last row.
                         Do While COM.ArrUploader(COM.UplAdrRow + COM.UplRowMem, 0) = 0
-                            rowStart += COM.ArrUploader(COM.UplAdrRow + COM.UplRowMem, 1)
+                            PacketLength += COM.ArrUploader(COM.UplAdrRow + COM.UplRowMem, 1)
                             COM.UplRowMem += 1
-                            rowNumb += 1
-                            If rowStart >= 64 OrElse COM.UplAdrRow + COM.UplRowMem >= COM.ArrUploader(0, 0) Then
+                            RowCount += 1
+                            If PacketLength >= 64 OrElse COM.UplAdrRow + COM.UplRowMem >= COM.ArrUploader(0, 0) Then
                                 Exit Do
                             End If
                         Loop
-                        ' The length field gets the total before rowStart is counted down as the
-                        ' remaining bytes.
-                        Def.ArrSend(cntValue) = rowStart
-                        cntValue += 1
-                        rowStep = 2
-                        Do While rowNumb > 0 'Dong
+                        ' The length field gets the total before PacketLength is counted down as
+                        ' the remaining bytes.
+                        Def.ArrSend(SendIndex) = PacketLength
+                        SendIndex += 1
+                        DataColumn = 2
+                        Do While RowCount > 0
                             For i = 1 To 16
                                 ' Once the total is used up, the remaining slots are sent as 255,
                                 ' so every packed row still sends 16 bytes.
-                                If 0 >= rowStart Then
-                                    Def.ArrSend(cntValue) = 255
+                                If 0 >= PacketLength Then
+                                    Def.ArrSend(SendIndex) = 255
                                 Else
                                     ' Row data starts at column 2, after the type and length
                                     ' columns.
-                                    Def.ArrSend(cntValue) = COM.ArrUploader(COM.UplAdrRow, rowStep)
+                                    Def.ArrSend(SendIndex) = COM.ArrUploader(COM.UplAdrRow, DataColumn)
                                 End If
 
-                                cntValue += 1
-                                rowStep += 1
-                                rowStart -= 1
+                                SendIndex += 1
+                                DataColumn += 1
+                                PacketLength -= 1
                             Next
                             ' After this loop UplAdrRow is one past the packed rows, and UplRowMem
                             ' is the number of rows packed. The next page acknowledgement reads
                             ' both.
                             COM.UplAdrRow += 1
-                            rowStep = 2
-                            rowNumb -= 1
+                            DataColumn = 2
+                            RowCount -= 1
                         Loop
                     ElseIf Data = 1 Then
                         COM.TrmCntInstr = 5
@@ -244,43 +243,43 @@ Partial Public Class main
                         ' 16 data bytes.
                         COM.TrmCntInstr = 21
                         COM.TrmNumInstr = 252
-                        cntValue = 0
-                        Def.ArrSend(cntValue) = 21
-                        cntValue += 1
+                        SendIndex = 0
+                        Def.ArrSend(SendIndex) = 21
+                        SendIndex += 1
                         'Page
-                        Def.ArrSend(cntValue) = Def.Byte_L
-                        cntValue += 1
-                        Def.ArrSend(cntValue) = Def.Byte_H
-                        cntValue += 1
-                        rowNumb = 0
+                        Def.ArrSend(SendIndex) = Def.Byte_L
+                        SendIndex += 1
+                        Def.ArrSend(SendIndex) = Def.Byte_H
+                        SendIndex += 1
+                        RowCount = 0
                         COM.UplRowMem = 0
                         Do While COM.ArrUploader(COM.UplAdrRow + COM.UplRowMem, 0) = 0
-                            rowStart += COM.ArrUploader(COM.UplAdrRow + COM.UplRowMem, 1)
+                            PacketLength += COM.ArrUploader(COM.UplAdrRow + COM.UplRowMem, 1)
                             COM.UplRowMem += 1
-                            rowNumb += 1
+                            RowCount += 1
                             ' Each EEPROM packet stops at 16 bytes, where a flash packet stops at
                             ' 64.
-                            If rowStart >= 16 OrElse COM.UplAdrRow + COM.UplRowMem >= COM.ArrUploader(0, 0) Then
+                            If PacketLength >= 16 OrElse COM.UplAdrRow + COM.UplRowMem >= COM.ArrUploader(0, 0) Then
                                 Exit Do
                             End If
                         Loop
-                        Def.ArrSend(cntValue) = rowStart
-                        cntValue += 1
-                        rowStep = 2
-                        Do While rowNumb > 0 'row
+                        Def.ArrSend(SendIndex) = PacketLength
+                        SendIndex += 1
+                        DataColumn = 2
+                        Do While RowCount > 0
                             For i = 1 To 16
-                                If 0 >= rowStart Then
-                                    Def.ArrSend(cntValue) = 255
+                                If 0 >= PacketLength Then
+                                    Def.ArrSend(SendIndex) = 255
                                 Else
-                                    Def.ArrSend(cntValue) = COM.ArrUploader(COM.UplAdrRow, rowStep)
+                                    Def.ArrSend(SendIndex) = COM.ArrUploader(COM.UplAdrRow, DataColumn)
                                 End If
-                                cntValue += 1
-                                rowStep += 1
-                                rowStart -= 1
+                                SendIndex += 1
+                                DataColumn += 1
+                                PacketLength -= 1
                             Next
                             COM.UplAdrRow += 1
-                            rowStep = 2
-                            rowNumb -= 1
+                            DataColumn = 2
+                            RowCount -= 1
                         Loop
                     ElseIf Data = 1 Then
                         COM.TrmCntInstr = 5
@@ -332,7 +331,7 @@ Partial Public Class main
         ListBox2.Items.Add(Def.ArrSend(0))
     End Sub
 
-    Private Sub ToolStripComboBox1_Click(sender As Object, e As EventArgs) Handles Set_Com.Click, Set_Com.MouseEnter
+    Private Sub Set_Com_Click(sender As Object, e As EventArgs) Handles Set_Com.Click, Set_Com.MouseEnter
         Dim Port As String
         ' The list is cleared and refilled on every click, so it shows only the ports present now.
         ' Mono raises no Click here, so the list is also refilled when the mouse comes over it.
@@ -396,7 +395,7 @@ Partial Public Class main
         End If
     End Sub
 
-    Private Sub HScrollBar1_Scroll(sender As Object, e As ScrollEventArgs) Handles Bar1.Scroll
+    Private Sub Bar1_Scroll(sender As Object, e As ScrollEventArgs) Handles Bar1.Scroll
         Dim Cnt As Integer = 0
         Dim temp1 As Double = 0
     End Sub
