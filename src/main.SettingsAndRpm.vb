@@ -74,13 +74,13 @@ Partial Public Class main
         ArrGear(10, StpPntr) = IntegerToByteL(Data2)
         ArrGear(11, StpPntr) = IntegerToByteH(Data2)
     End Sub
-    Private Sub NumericUpDown01P_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Pump_AccuPressSet_Min.ValueChanged
+    Private Sub NUD_Pump_AccuPressSet_Min_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Pump_AccuPressSet_Min.ValueChanged
         Data2 = CInt(NUD_Pump_AccuPressSet_Min.Value)
         ' CByte throws OverflowException for values outside 0 to 255; the control's range must
         ' stay inside it.
         ArrGear(15, StpPntr) = CByte(Data2)
     End Sub
-    Private Sub NumericUpDown02P_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Pump_AccuPressSet_Max.ValueChanged
+    Private Sub NUD_Pump_AccuPressSet_Max_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUD_Pump_AccuPressSet_Max.ValueChanged
         Data2 = CInt(NUD_Pump_AccuPressSet_Max.Value)
         ArrGear(16, StpPntr) = CByte(Data2)
     End Sub
@@ -230,7 +230,7 @@ Partial Public Class main
     ''' Refresh forces an immediate repaint, so the pointer follows the bar while it is dragged.
     ''' </summary>
     Private Sub HScrollBar3_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar3.Scroll
-        test1 = HScrollBar3.Value
+        PointerAngle = HScrollBar3.Value
         P_GearView.Refresh()
     End Sub
 
@@ -246,118 +246,116 @@ Partial Public Class main
         Dim x0, y0 As Integer
         x0 = 130
         y0 = 130
-        Dim PenRed As Pen
-        Dim PenBlk As Pen
+        Dim BandPen As Pen
         Dim AnPnt() As Point
-        Dim w0X As Integer = 200
-        Dim w0Y As Integer = 200
+        Dim Ring1Width As Integer = 200
+        Dim Ring1Height As Integer = 200
 
-        Dim w1 As Integer = 216
-        Dim w2 As Integer = 216
+        Dim Ring2Width As Integer = 216
+        Dim Ring2Height As Integer = 216
 
-        Dim w3 As Integer = 232
-        Dim w4 As Integer = 232
+        Dim Ring3Width As Integer = 232
+        Dim Ring3Height As Integer = 232
 
-        Dim w4X, w5Y As Integer
-        Dim xa, ya As Integer
+        Dim BoxX, BoxY As Integer
+        Dim GrowX, GrowY As Integer
 
         Dim MoveYS As Double, MoveXS As Double
 
         ' Draw Outer Circle
-        w4X = CInt(x0 - w0X / 2)
+        BoxX = CInt(x0 - Ring1Width / 2)
         ' Diameters 200, 216 and 232 give radii 100, 108 and 116; the bands below fill the gaps
         ' between them.
-        w5Y = CInt(y0 - w0Y / 2)
-        e.Graphics.DrawEllipse(System.Drawing.Pens.Black, w4X, w5Y, w0X, w0Y)
+        BoxY = CInt(y0 - Ring1Height / 2)
+        e.Graphics.DrawEllipse(System.Drawing.Pens.Black, BoxX, BoxY, Ring1Width, Ring1Height)
 
         'Draw Inner Circle
-        w4X = CInt(x0 - w1 / 2)
-        w5Y = CInt(y0 - w2 / 2)
-        e.Graphics.DrawEllipse(System.Drawing.Pens.Black, w4X, w5Y, w1, w2)
+        BoxX = CInt(x0 - Ring2Width / 2)
+        BoxY = CInt(y0 - Ring2Height / 2)
+        e.Graphics.DrawEllipse(System.Drawing.Pens.Black, BoxX, BoxY, Ring2Width, Ring2Height)
 
         '--------------------------------
-        w4X = CInt(x0 - w3 / 2)
-        w5Y = CInt(y0 - w4 / 2)
-        e.Graphics.DrawEllipse(System.Drawing.Pens.Blue, w4X, w5Y, w3, w4)
+        BoxX = CInt(x0 - Ring3Width / 2)
+        BoxY = CInt(y0 - Ring3Height / 2)
+        e.Graphics.DrawEllipse(System.Drawing.Pens.Blue, BoxX, BoxY, Ring3Width, Ring3Height)
         '-----------------------------
 
-        w4X = CInt(x0 - (w0X / 2) - 4)
-        ' The arc box is the 200 circle grown by xa = 8 and shifted by 4 = xa / 2: x = 130 - 100 -
-        ' 4 = 26, size 208, radius 104, centre still 130. The 8 px pen then covers radii 100 to
-        ' 108. Changing a diameter means changing the 4 as well.
-        w5Y = CInt(y0 - (w0Y / 2) - 4)
+        BoxX = CInt(x0 - (Ring1Width / 2) - 4)
+        ' The arc box is the 200 circle grown by GrowX = 8 and shifted by 4 = GrowX / 2:
+        ' x = 130 - 100 - 4 = 26, size 208, radius 104, centre still 130. The 8 px pen then covers
+        ' radii 100 to 108. Changing a diameter means changing the 4 as well.
+        BoxY = CInt(y0 - (Ring1Height / 2) - 4)
 
-        xa = CInt((w1 - w0X) / 2)
-        ya = CInt((w2 - w0Y) / 2)
-        PenRed = New Pen(Color.Black, 8.0F)
+        GrowX = CInt((Ring2Width - Ring1Width) / 2)
+        GrowY = CInt((Ring2Height - Ring1Height) / 2)
+        BandPen = New Pen(Color.Black, 8.0F)
         '-------------------1---------------------------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 0, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring1Width + GrowX, Ring1Height + GrowY, 0, 30)
         '-------------------2------------------------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 45, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring1Width + GrowX, Ring1Height + GrowY, 45, 30)
         '-------------------3--------------------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 90, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring1Width + GrowX, Ring1Height + GrowY, 90, 30)
         '-------------------4-----------------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 135, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring1Width + GrowX, Ring1Height + GrowY, 135, 30)
         '-------------------5-------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 180, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring1Width + GrowX, Ring1Height + GrowY, 180, 30)
         '-------------------6--------------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 225, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring1Width + GrowX, Ring1Height + GrowY, 225, 30)
         '-------------------7---------------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 270, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring1Width + GrowX, Ring1Height + GrowY, 270, 30)
         '-------------------8------------------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w0X + xa, w0Y + ya, 315, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring1Width + GrowX, Ring1Height + GrowY, 315, 30)
         '-----------------------------------------
-        PenRed.Dispose()
+        BandPen.Dispose()
 
         '------------------------------------------CIRCLE-------------
-        w4X = CInt(x0 - (w1 / 2) - 4)
+        BoxX = CInt(x0 - (Ring2Width / 2) - 4)
         ' Same scheme one ring out: x = 130 - 108 - 4 = 18, size 224, radius 112, pen covering
         ' radii 108 to 116.
-        w5Y = CInt(y0 - (w2 / 2) - 4)
+        BoxY = CInt(y0 - (Ring2Height / 2) - 4)
 
-        xa = CInt((w3 - w1) / 2)
-        ya = CInt((w4 - w2) / 2)
-        PenRed = New Pen(Color.Blue, 8.0F)
+        GrowX = CInt((Ring3Width - Ring2Width) / 2)
+        GrowY = CInt((Ring3Height - Ring2Height) / 2)
+        BandPen = New Pen(Color.Blue, 8.0F)
         '-------------------1----------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 0, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring2Width + GrowX, Ring2Height + GrowY, 0, 30)
         '-------------------2----------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 45, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring2Width + GrowX, Ring2Height + GrowY, 45, 30)
         '-------------------3----------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 90, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring2Width + GrowX, Ring2Height + GrowY, 90, 30)
         '-------------------4----------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 135, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring2Width + GrowX, Ring2Height + GrowY, 135, 30)
         '-------------------5------------------
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 180, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring2Width + GrowX, Ring2Height + GrowY, 180, 30)
         '-------------------6
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 225, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring2Width + GrowX, Ring2Height + GrowY, 225, 30)
         '-------------------7
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 270, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring2Width + GrowX, Ring2Height + GrowY, 270, 30)
         '-------------------8
-        e.Graphics.DrawArc(PenRed, w4X, w5Y, w1 + xa, w2 + ya, 315, 30)
+        e.Graphics.DrawArc(BandPen, BoxX, BoxY, Ring2Width + GrowX, Ring2Height + GrowY, 315, 30)
 
         '-----------------------
-        axT = w0X / 2 - 4
+        axT = Ring1Width / 2 - 4
         ' Pointer triangle relative to the centre: tip at (96, 0), just inside the radius 100
         ' circle, and base corners at (80, -10) and (80, 10).
         ayT = 0
 
-        bxT = w0X / 2 - 20
+        bxT = Ring1Width / 2 - 20
         byT = -10
 
-        cxT = w0X / 2 - 20
+        cxT = Ring1Width / 2 - 20
         cyT = 10
 
         ' rotation angle
-        Dim Axis As Double
-        Axis = 0
+        Dim Angle As Double
         ' Rotation in degrees. The screen y axis points down, so positive angles turn clockwise;
         ' at 90 the tip lands at (0, 96), drawn at (130, 226).
-        Axis = test1
+        Angle = PointerAngle
 
         MoveXS = axT
         MoveYS = ayT
-        axTmp = MoveXS * System.Math.Cos(Axis * Math.PI / 180) - MoveYS * System.Math.Sin(Axis * Math.PI / 180)
-        ayTmp = MoveXS * System.Math.Sin(Axis * Math.PI / 180) + MoveYS * System.Math.Cos(Axis * Math.PI / 180)
+        axTmp = MoveXS * System.Math.Cos(Angle * Math.PI / 180) - MoveYS * System.Math.Sin(Angle * Math.PI / 180)
+        ayTmp = MoveXS * System.Math.Sin(Angle * Math.PI / 180) + MoveYS * System.Math.Cos(Angle * Math.PI / 180)
         ' Each rotated corner is rounded to whole pixels before the centre offset is added.
         axT = CInt(axTmp)
         ayT = CInt(ayTmp)
@@ -366,8 +364,8 @@ Partial Public Class main
 
         MoveXS = bxT
         MoveYS = byT
-        axTmp = MoveXS * System.Math.Cos(Axis * Math.PI / 180) - MoveYS * System.Math.Sin(Axis * Math.PI / 180)
-        ayTmp = MoveXS * System.Math.Sin(Axis * Math.PI / 180) + MoveYS * System.Math.Cos(Axis * Math.PI / 180)
+        axTmp = MoveXS * System.Math.Cos(Angle * Math.PI / 180) - MoveYS * System.Math.Sin(Angle * Math.PI / 180)
+        ayTmp = MoveXS * System.Math.Sin(Angle * Math.PI / 180) + MoveYS * System.Math.Cos(Angle * Math.PI / 180)
         bxT = CInt(axTmp)
         byT = CInt(ayTmp)
         'Draw Second Point
@@ -375,22 +373,20 @@ Partial Public Class main
 
         MoveXS = cxT
         MoveYS = cyT
-        axTmp = MoveXS * System.Math.Cos(Axis * Math.PI / 180) - MoveYS * System.Math.Sin(Axis * Math.PI / 180)
-        ayTmp = MoveXS * System.Math.Sin(Axis * Math.PI / 180) + MoveYS * System.Math.Cos(Axis * Math.PI / 180)
+        axTmp = MoveXS * System.Math.Cos(Angle * Math.PI / 180) - MoveYS * System.Math.Sin(Angle * Math.PI / 180)
+        ayTmp = MoveXS * System.Math.Sin(Angle * Math.PI / 180) + MoveYS * System.Math.Cos(Angle * Math.PI / 180)
         cxT = CInt(axTmp)
         cyT = CInt(ayTmp)
         'Draw Third Point
         Dim pt3 As Point = New Point(CInt(cxT + x0), CInt(cyT + y0))
 
         AnPnt = New Point() {pt1, pt2, pt3}
-        PenBlk = New Pen(Color.Red, 3.0F)
         ' Fill Red Triangle
-        Dim brush00 As SolidBrush
-        brush00 = New SolidBrush(Color.Red)
-        e.Graphics.FillPolygon(brush00, AnPnt)
-        PenRed.Dispose()
-        PenBlk.Dispose()
-        brush00.Dispose()
+        Dim PointerBrush As SolidBrush
+        PointerBrush = New SolidBrush(Color.Red)
+        e.Graphics.FillPolygon(PointerBrush, AnPnt)
+        BandPen.Dispose()
+        PointerBrush.Dispose()
     End Sub
 
 #End Region
@@ -438,7 +434,7 @@ Partial Public Class main
     ''' <summary>
     ''' Shows the raw bar value and sends it as instruction 53.
     ''' </summary>
-    Private Sub HScrollBar1_Scroll_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar1.Scroll
+    Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar1.Scroll
         Label64.Text = CStr(HScrollBar1.Value)
         TrmCntInstr = 3
         TrmNumInstr = 53

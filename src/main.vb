@@ -145,7 +145,7 @@ Partial Public Class main
     Private RPMsetupDisable As Boolean
     Private RPMTest As Integer
 
-    Private test1 As Integer
+    Private PointerAngle As Integer
 
 #End Region
 
