@@ -33,7 +33,7 @@ Module COM
     '********************************************************************************
     Public Sub SciTransmit3(ByRef TrmArr1 As Array)
         Dim Cnt As Integer
-        Dim Pnt As Integer
+        Dim FrameLen As Integer
 
         ' Frame layout: sync 222 and 218, a length byte, the instruction byte, the payload, then a
         ' checksum. The length byte counts instruction, payload and checksum.
@@ -41,15 +41,15 @@ Module COM
         TrmArr1(1) = 218
         TrmArr1(2) = TrmCntInstr + 1
         TrmArr1(3) = TrmNumInstr
-        ' Pnt is the whole frame length. TrmCntInstr 3 gives length 4, a 7-byte frame with two
-        ' payload bytes from ArrSend.
-        Pnt = TrmArr1(2) + 3
+        ' FrameLen is the whole frame length. TrmCntInstr 3 gives length 4, a 7-byte frame with
+        ' two payload bytes from ArrSend.
+        FrameLen = TrmArr1(2) + 3
         TrmChcksum = TrmArr1(2) + TrmArr1(3)
         Cnt = 4
-        If Pnt > 5 Then
-            ' After the loop Cnt is Pnt - 1, one past the last payload byte; with no payload it
-            ' stays 4. The checksum is written at Cnt.
-            For Cnt = 4 To Pnt - 2
+        If FrameLen > 5 Then
+            ' After the loop Cnt is FrameLen - 1, one past the last payload byte; with no payload
+            ' it stays 4. The checksum is written at Cnt.
+            For Cnt = 4 To FrameLen - 2
                 TrmArr1(Cnt) = ArrSend(Cnt - 4)
                 TrmChcksum += TrmArr1(Cnt)
             Next
@@ -72,17 +72,17 @@ Module COM
     '********************************************************************************
     Public Sub SciTransmit2(ByRef TrmArr1 As Array)
         Dim Cnt As Integer
-        Dim Pnt As Integer
+        Dim FrameLen As Integer
 
         ' Length, instruction and payload must already be in bytes 2 onward; only the sync bytes
         ' and checksum are added here.
         TrmArr1(0) = 222
         TrmArr1(1) = 218
-        Pnt = TrmArr1(2) + 3
+        FrameLen = TrmArr1(2) + 3
         TrmChcksum = TrmArr1(2) + TrmArr1(3)
         Cnt = 4
-        If Pnt > 5 Then
-            For Cnt = 4 To Pnt - 2
+        If FrameLen > 5 Then
+            For Cnt = 4 To FrameLen - 2
                 TrmChcksum += TrmArr1(Cnt)
             Next
         End If
@@ -102,18 +102,18 @@ Module COM
     ''' </summary>
     Public Sub SciTransmit(ByVal TrmNumInstr As Integer, ByVal TrmCntInstr As Integer, ByVal ArrGear As Array, ByVal TrmArrClm As Integer)
         Dim Cnt As Integer
-        Dim Pnt As Integer
+        Dim FrameLen As Integer
 
         TrmArr1(0) = 222
         TrmArr1(1) = 218
         TrmArr1(2) = TrmCntInstr + 1
-        Pnt = TrmArr1(2) + 3
+        FrameLen = TrmArr1(2) + 3
         TrmChcksum = TrmArr1(2)
         TrmArr1(3) = TrmNumInstr
         TrmChcksum += TrmArr1(3)
         Cnt = 4
-        If Pnt > 5 Then
-            For Cnt = 4 To Pnt - 2
+        If FrameLen > 5 Then
+            For Cnt = 4 To FrameLen - 2
                 TrmArr1(Cnt) = ArrGear(Cnt - 4, TrmArrClm)
                 TrmChcksum += ArrGear(Cnt - 4, TrmArrClm)
             Next
@@ -146,10 +146,10 @@ Module COM
     ''' flag, row 1 the length minus 1, rows 2 onward instruction and payload.
     ''' </summary>
     Public Sub SciReceiver(ByVal Data As Integer)
-        Dim Cnt2 As Integer
-        Dim RcvLen As Integer
+        Dim Flag As Integer
+        Dim Slot As Integer
 
-        Cnt2 = 0
+        Flag = 0
         ' At the start of a frame, use the first column whose row 0 flag is 0, so frames already
         ' flagged valid are kept.
         If PrcsInstr = False Then
@@ -157,9 +157,9 @@ Module COM
             RcvPntLine = 1
             RcvSync = 0
             RcvPntClm = 0
-            For RcvLen = 1 To 50
-                Cnt2 = RcvArr(0, RcvPntClm)
-                If Cnt2 <> 0 Then
+            For Slot = 1 To 50
+                Flag = RcvArr(0, RcvPntClm)
+                If Flag <> 0 Then
                     RcvPntClm += 1
                     If RcvPntClm = RcvInstr + 1 Then
                         System.Windows.Forms.MessageBox.Show("Full instruction buffer")

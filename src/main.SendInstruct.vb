@@ -9,18 +9,18 @@ Partial Public Class main
     ''' the 2-D ArrGear, with rows counted from 0.
     ''' </summary>
     Public Sub SendInstruct(ByVal TrmNumInstr As Integer, ByVal TrmCntInstr As Integer, ByVal ArrGear As Array, ByVal TrmArrClm As Integer)
-        Dim Crc1, Cnt1 As Integer
+        Dim FrameLen, Cnt1 As Integer
         ' Byte 2 is one more than TrmCntInstr, and the frame written is that plus 3 bytes long.
         ' For example, TrmCntInstr 3 gives 4 here and 7 bytes sent.
         TrmArr1(2) = TrmCntInstr + 1
         TrmArr1(3) = TrmNumInstr
-        ' Crc1 is the full frame length, and the loop stops at Crc1 - 2, so the last index is not
-        ' filled here. With Crc1 7 it fills indices 4 and 5 from rows 0 and 1.
-        Crc1 = TrmArr1(2) + 3 '14.06.2012
+        ' FrameLen is the full frame length, and the loop stops at FrameLen - 2, so the last index
+        ' is not filled here. With FrameLen 7 it fills indices 4 and 5 from rows 0 and 1.
+        FrameLen = TrmArr1(2) + 3 '14.06.2012
 
         ' A TrmCntInstr of 2 or less gives no payload bytes, only the header.
-        If (Crc1 > 5) Then
-            For Cnt1 = 4 To Crc1 - 2
+        If (FrameLen > 5) Then
+            For Cnt1 = 4 To FrameLen - 2
                 ' CByte throws OverflowException for values outside 0 to 255 and rounds fractions.
                 TrmArr1(Cnt1) = CByte(ArrGear(Cnt1 - 4, TrmArrClm))
             Next
@@ -44,13 +44,13 @@ Partial Public Class main
     ''' index 0.
     ''' </summary>
     Public Sub SendInstruct2(ByVal TrmNumInstr As Integer, ByVal TrmCntInstr As Integer, ByVal ArrSend As Array)
-        Dim Crc1, Cnt1 As Integer
+        Dim FrameLen, Cnt1 As Integer
         TrmArr1(2) = TrmCntInstr + 1
         TrmArr1(3) = TrmNumInstr
-        Crc1 = TrmArr1(2) + 3 '14.06.2012
+        FrameLen = TrmArr1(2) + 3 '14.06.2012
 
-        If (Crc1 > 5) Then
-            For Cnt1 = 4 To Crc1 - 2
+        If (FrameLen > 5) Then
+            For Cnt1 = 4 To FrameLen - 2
                 TrmArr1(Cnt1) = CByte(ArrSend(Cnt1 - 4))
             Next
         End If
