@@ -540,7 +540,7 @@ Partial Public Class main
         End If
     End Sub
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Must run first; everything below and NewMap use ArrGear.
         SetArrGear()
@@ -622,8 +622,8 @@ Partial Public Class main
         Next
 
         ' add the handler to each checkbox
-        For Each dboCB As CheckBox In RPM.Controls.OfType(Of CheckBox)()
-            AddHandler dboCB.Click, AddressOf CheckBox_Change
+        For Each CBX As CheckBox In RPM.Controls.OfType(Of CheckBox)()
+            AddHandler CBX.Click, AddressOf CheckBox_Change
         Next
 
         ' Default option A for every gear before the first RPM calculation.
@@ -646,10 +646,10 @@ Partial Public Class main
     End Sub
 
     Private Sub ViewLever()
-        Dim Red, White As System.Drawing.SolidBrush
+        Dim Fuchsia, White As System.Drawing.SolidBrush
         Dim PosX, PosY As Integer
         Dim g As Graphics
-        Dim LeverMax, ActivX, PasivX, LvrWidth As Integer
+        Dim LeverMax, ForwardFill, ReverseFill, LvrWidth As Integer
 
         ' Fixed form coordinates. Drawing goes straight onto the form surface and is not repainted
         ' by Paint.
@@ -658,20 +658,20 @@ Partial Public Class main
         LeverMax = 128
         LvrWidth = 20
 
-        Red = New SolidBrush(Color.Fuchsia)
+        Fuchsia = New SolidBrush(Color.Fuchsia)
         White = New SolidBrush(Color.White)
 
 
         g = CreateGraphics()
 
-        ActivX = 0
-        PasivX = 0
+        ForwardFill = 0
+        ReverseFill = 0
 
         ' Lever above 128 fills the forward bar upward by Lever - 128 pixels. Lever below 128
         ' fills the reverse bar downward by 128 - Lever. For example, 200 gives a 72 px forward
         ' fill and 100 gives a 28 px reverse fill.
-        If Lever > LeverMax Then ActivX = Lever - LeverMax
-        If Lever < LeverMax Then PasivX = LeverMax - Lever
+        If Lever > LeverMax Then ForwardFill = Lever - LeverMax
+        If Lever < LeverMax Then ReverseFill = LeverMax - Lever
 
         ' Clears both bars first so the previous fill does not remain.
         g.FillRectangle(White, PosX + 1, PosY + 1, LvrWidth - 1, LeverMax - 1)
@@ -679,7 +679,7 @@ Partial Public Class main
 
         'Forward marker
         g.FillEllipse(System.Drawing.Brushes.Gray, PosX, PosY + LeverMax + 3, LvrWidth, LvrWidth)
-        g.FillRectangle(Red, PosX + 1, PosY + LeverMax - ActivX, LvrWidth - 1, ActivX)
+        g.FillRectangle(Fuchsia, PosX + 1, PosY + LeverMax - ForwardFill, LvrWidth - 1, ForwardFill)
         g.DrawRectangle(Pens.Black, PosX, PosY, LvrWidth, LeverMax)
         ' The middle marker turns red only at exactly 128 and only while ComStart is set.
         If Lever = LeverMax Then
@@ -689,10 +689,10 @@ Partial Public Class main
         g.DrawEllipse(Pens.Black, PosX, PosY + LeverMax + 3, LvrWidth, LvrWidth)
 
         'Reverse
-        g.FillRectangle(Red, PosX + 1, PosY + LeverMax + LvrWidth + 6 + 1, LvrWidth - 1, PasivX)
+        g.FillRectangle(Fuchsia, PosX + 1, PosY + LeverMax + LvrWidth + 6 + 1, LvrWidth - 1, ReverseFill)
         g.DrawRectangle(Pens.Black, PosX, PosY + LeverMax + LvrWidth + 6, LvrWidth, LeverMax)
         g.Dispose()
-        Red.Dispose()
+        Fuchsia.Dispose()
         White.Dispose()
 
         LeverShape = True

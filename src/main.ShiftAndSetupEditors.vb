@@ -357,7 +357,7 @@ Partial Public Class main
     ''' <summary>
     ''' Rows 30 and 31 form the last two-part value written for a down-shift gear.
     ''' </summary>
-    Private Sub NumericUpDown16D_ValueChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown16D.ValueChanged
+    Private Sub NumericUpDown16D_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown16D.ValueChanged
         Dim i As Integer
         Data2 = NumericUpDown16D.Value
         ArrGear(30, GearDw) = IntegerToByteL(Data2)

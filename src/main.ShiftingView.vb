@@ -250,10 +250,10 @@ Partial Public Class main
 
 
     Sub SetShifting()
-        Dim Errortmp As Integer = 0
+        Dim GearCount As Integer = 0
         ' NumericUpDown.Value is a Decimal, and assigning it to an Integer rounds to the nearest
         ' whole number. It is read once, before any controls are refilled.
-        Errortmp = NumericUpDown03S.Value
+        GearCount = NumericUpDown03S.Value
 
         ' GearIndex picks the ArrGear rows shown. Gear 1 shows upshift row 1 and downshift row 0
         ' with the downshift panel disabled. Gears 2 to 9 show downshift row 10 plus the gear
@@ -274,7 +274,7 @@ Partial Public Class main
                 ' When NumericUpDown03S equals the selected gear, row 0 is still loaded into the
                 ' upshift controls and the panel is disabled, so it shows row 0 values rather than
                 ' the gear's own.
-                If Errortmp = 2 Then
+                If GearCount = 2 Then
                     Def.GearUp = 0
                     SetTimUp(Def.ArrGear, Def.GearUp)
                     GroupBox1.Enabled = False
@@ -288,7 +288,7 @@ Partial Public Class main
                 GroupBox2.Enabled = True
 
             Case 3
-                If Errortmp = 3 Then
+                If GearCount = 3 Then
                     Def.GearUp = 0
                     SetTimUp(Def.ArrGear, Def.GearUp)
                     GroupBox1.Enabled = False
@@ -302,7 +302,7 @@ Partial Public Class main
                 GroupBox2.Enabled = True
 
             Case 4
-                If Errortmp = 4 Then
+                If GearCount = 4 Then
                     Def.GearUp = 0
                     SetTimUp(Def.ArrGear, Def.GearUp)
                     GroupBox1.Enabled = False
@@ -316,7 +316,7 @@ Partial Public Class main
                 GroupBox2.Enabled = True
 
             Case 5
-                If Errortmp = 5 Then
+                If GearCount = 5 Then
                     Def.GearUp = 0
                     SetTimUp(Def.ArrGear, Def.GearUp)
                     GroupBox1.Enabled = False
@@ -330,7 +330,7 @@ Partial Public Class main
                 GroupBox2.Enabled = True
 
             Case 6
-                If Errortmp = 6 Then
+                If GearCount = 6 Then
                     Def.GearUp = 0
                     SetTimUp(Def.ArrGear, Def.GearUp)
                     GroupBox1.Enabled = False
@@ -344,7 +344,7 @@ Partial Public Class main
                 GroupBox2.Enabled = True
 
             Case 7
-                If Errortmp = 7 Then
+                If GearCount = 7 Then
                     Def.GearUp = 0
                     SetTimUp(Def.ArrGear, Def.GearUp)
                     GroupBox1.Enabled = False
@@ -358,7 +358,7 @@ Partial Public Class main
                 GroupBox2.Enabled = True
 
             Case 8
-                If Errortmp = 8 Then
+                If GearCount = 8 Then
                     Def.GearUp = 0
                     SetTimUp(Def.ArrGear, Def.GearUp)
                     GroupBox1.Enabled = False
@@ -372,7 +372,7 @@ Partial Public Class main
                 GroupBox2.Enabled = True
 
             Case 9
-                If Errortmp = 9 Then
+                If GearCount = 9 Then
                     Def.GearUp = 0
                     SetTimUp(Def.ArrGear, Def.GearUp)
                     GroupBox1.Enabled = False
