@@ -70,8 +70,7 @@ Public Class Uploader
             ' Header layout after "V:" is type (4 hex chars), row (2), version (2); e.g. "001A"
             ' gives "26".
             Txt2 = Txt.Substring(2, 4)
-            Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-            UploaderType = Data3
+            UploaderType = Convert.ToInt32(Txt2, 16)
 
             Txt2 = Txt.Substring(6, 2)
             UploaderRow = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
@@ -114,18 +113,15 @@ Public Class Uploader
                     Column = Column + 1
                     CharIndex = CharIndex + 2
                     Txt2 = Txt.Substring(CharIndex, 2)
-                    Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(Row, Column) = Data3
+                    ArrUploader(Row, Column) = Convert.ToInt32(Txt2, 16)
                     Column = Column + 1
                     CharIndex = CharIndex + 2
                     Txt2 = Txt.Substring(CharIndex, 2)
-                    Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(Row, Column) = Data3
+                    ArrUploader(Row, Column) = Convert.ToInt32(Txt2, 16)
                     Column = Column + 1
                     CharIndex = CharIndex + 2
                     Txt2 = Txt.Substring(CharIndex, 2)
-                    Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(Row, Column) = Data3
+                    ArrUploader(Row, Column) = Convert.ToInt32(Txt2, 16)
                     Row = Row + 1
                     LineIndex = LineIndex + 1
                     LineStart = NextLineStart
@@ -144,18 +140,15 @@ Public Class Uploader
                     Column = Column + 1
                     CharIndex = CharIndex + 2
                     Txt2 = Txt.Substring(CharIndex, 2)
-                    Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(Row, Column) = Data3
+                    ArrUploader(Row, Column) = Convert.ToInt32(Txt2, 16)
                     Column = Column + 1
                     CharIndex = CharIndex + 2
                     Txt2 = Txt.Substring(CharIndex, 2)
-                    Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(Row, Column) = Data3
+                    ArrUploader(Row, Column) = Convert.ToInt32(Txt2, 16)
                     Column = Column + 1
                     CharIndex = CharIndex + 2
                     Txt2 = Txt.Substring(CharIndex, 2)
-                    Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(Row, Column) = Data3
+                    ArrUploader(Row, Column) = Convert.ToInt32(Txt2, 16)
                     Row = Row + 1
                     LineIndex = LineIndex + 1
                     LineStart = NextLineStart
@@ -178,8 +171,7 @@ Public Class Uploader
                 Do While Column < ByteCount + 1
                     Column = Column + 1
                     Txt2 = Txt.Substring(CharIndex, 2)
-                    Data3 = Convert.ToString(Convert.ToInt32(Txt2, 16), 10)
-                    ArrUploader(Row, Column) = Data3
+                    ArrUploader(Row, Column) = Convert.ToInt32(Txt2, 16)
                     CharIndex = CharIndex + 2
                 Loop
 
