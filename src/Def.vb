@@ -20,7 +20,6 @@ Module Def
     Public Bit As Boolean = False
     Public Cnt As Integer = 0
     Public Message As Integer = 0
-    Public test10 As Boolean = False
     ''' <summary>
     ''' Row 0 of each column gets its own column index, so that column's frame payload starts with
     ''' that number. Other rows are left as they are.

@@ -10,12 +10,10 @@ Partial Public Class main
 #Region "Public Values"
 
     Private M_TPS As Integer = 0
-    Dim a As Double = 0
     ''' <summary>
     ''' Gear and lever start nonzero, unlike the other fields.
     ''' </summary>
     Private M_GEAR As Integer = &H20
-    Private value As Integer = 0
 
 
     Private Lever As Integer = &H80

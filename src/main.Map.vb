@@ -5,7 +5,6 @@ Partial Public Class main
     Inherits System.Windows.Forms.Form
 
     Sub SetSetup()
-        Dim X As Double
         Dim Y, BarOffset, GearSel As Integer
 
         ' Suppresses the RPM count event while the controls below are filled from the map, so
@@ -15,8 +14,6 @@ Partial Public Class main
         ' An exception from any assignment skips all remaining fields without a message; the flag
         ' is still cleared after the block.
         Try
-
-            X = 0
 
             'Setup Control 0x65 (pag.17)
             Data = ArrGear(1, 20)
@@ -278,15 +275,15 @@ Partial Public Class main
                 CBX_Setup_Shifting_BlocOutForRevLight.Checked = False
             End If
 
-            NUD_Pump_AccuPressSet_Min.Value = CInt(ArrGear(15, 20))
-            NUD_Pump_AccuPressSet_Max.Value = CInt(ArrGear(16, 20))
+            NUD_Pump_AccuPressSet_Min.Value = ArrGear(15, 20)
+            NUD_Pump_AccuPressSet_Max.Value = ArrGear(16, 20)
 
             ' Extra headroom added to the progress bar maximum above the configured bar value.
             BarOffset = 10
             ' Stored in tenths, so a byte of 45 shows as 4.5.
             NUD_Pump_PressSensVoltSet_Min.Value = ArrGear(17, 20) / 10
             NUD_Pump_PressSensVoltSet_Max.Value = ArrGear(18, 20) / 10
-            NUD_Pump_PressSensVoltSet_MaxBar.Value = CInt(ArrGear(19, 20))
+            NUD_Pump_PressSensVoltSet_MaxBar.Value = ArrGear(19, 20)
 
             'Set Pump panel marker
             ProgressBar2.Maximum = NUD_Pump_PressSensVoltSet_MaxBar.Value + BarOffset
@@ -294,10 +291,10 @@ Partial Public Class main
             ' Maps a pressure value to an x pixel on the bar: Width * value / Maximum + left edge.
             ' For example, Width 200, Maximum 110 and value 55 give 100 plus the bar's x. The y
             ' position is fixed at 60.
-            Y = Round((ProgressBar2.Width * NUD_Pump_AccuPressSet_Min.Value / ProgressBar2.Maximum + ProgressBar2.Location.X) * 1.0)
+            Y = Round(ProgressBar2.Width * NUD_Pump_AccuPressSet_Min.Value / ProgressBar2.Maximum + ProgressBar2.Location.X)
             PNL_Pump_AccuPressMon_Min.Location = New Point(Y, 60)
 
-            Y = Round((ProgressBar2.Width * NUD_Pump_AccuPressSet_Max.Value / ProgressBar2.Maximum + ProgressBar2.Location.X) * 1.0)
+            Y = Round(ProgressBar2.Width * NUD_Pump_AccuPressSet_Max.Value / ProgressBar2.Maximum + ProgressBar2.Location.X)
             PNL_Pump_AccuPressMon_Max.Location = New Point(Y, 60)
 
             'RPM settings
@@ -364,27 +361,27 @@ Partial Public Class main
 
             ' Input values sit at indexes 11 to 17 and output values at indexes 21 to 27, one per
             ' gear.
-            NUD_Rpm_GearRatio_1_Input.Value = CInt(ArrGear(11, 21))
-            NUD_Rpm_GearRatio_2_Input.Value = CInt(ArrGear(12, 21))
-            NUD_Rpm_GearRatio_3_Input.Value = CInt(ArrGear(13, 21))
-            NUD_Rpm_GearRatio_4_Input.Value = CInt(ArrGear(14, 21))
-            NUD_Rpm_GearRatio_5_Input.Value = CInt(ArrGear(15, 21))
-            NUD_Rpm_GearRatio_6_Input.Value = CInt(ArrGear(16, 21))
-            NUD_Rpm_GearRatio_7_Input.Value = CInt(ArrGear(17, 21))
+            NUD_Rpm_GearRatio_1_Input.Value = ArrGear(11, 21)
+            NUD_Rpm_GearRatio_2_Input.Value = ArrGear(12, 21)
+            NUD_Rpm_GearRatio_3_Input.Value = ArrGear(13, 21)
+            NUD_Rpm_GearRatio_4_Input.Value = ArrGear(14, 21)
+            NUD_Rpm_GearRatio_5_Input.Value = ArrGear(15, 21)
+            NUD_Rpm_GearRatio_6_Input.Value = ArrGear(16, 21)
+            NUD_Rpm_GearRatio_7_Input.Value = ArrGear(17, 21)
 
-            NUD_Rpm_GearRatio_1_Output.Value = CInt(ArrGear(21, 21))
-            NUD_Rpm_GearRatio_2_Output.Value = CInt(ArrGear(22, 21))
-            NUD_Rpm_GearRatio_3_Output.Value = CInt(ArrGear(23, 21))
-            NUD_Rpm_GearRatio_4_Output.Value = CInt(ArrGear(24, 21))
-            NUD_Rpm_GearRatio_5_Output.Value = CInt(ArrGear(25, 21))
-            NUD_Rpm_GearRatio_6_Output.Value = CInt(ArrGear(26, 21))
-            NUD_Rpm_GearRatio_7_Output.Value = CInt(ArrGear(27, 21))
+            NUD_Rpm_GearRatio_1_Output.Value = ArrGear(21, 21)
+            NUD_Rpm_GearRatio_2_Output.Value = ArrGear(22, 21)
+            NUD_Rpm_GearRatio_3_Output.Value = ArrGear(23, 21)
+            NUD_Rpm_GearRatio_4_Output.Value = ArrGear(24, 21)
+            NUD_Rpm_GearRatio_5_Output.Value = ArrGear(25, 21)
+            NUD_Rpm_GearRatio_6_Output.Value = ArrGear(26, 21)
+            NUD_Rpm_GearRatio_7_Output.Value = ArrGear(27, 21)
 
             ' Final drive A gear is read from index 10, not next to B gear at index 29.
-            NUD_Rpm_FinalDrive_A_Gear.Value = CInt(ArrGear(10, 21))
-            NUD_Rpm_FinalDrive_B_Gear.Value = CInt(ArrGear(29, 21))
-            NUD_Rpm_FinalDrive_A_Pinion.Value = CInt(ArrGear(30, 21))
-            NUD_Rpm_FinalDrive_B_Pinion.Value = CInt(ArrGear(31, 21))
+            NUD_Rpm_FinalDrive_A_Gear.Value = ArrGear(10, 21)
+            NUD_Rpm_FinalDrive_B_Gear.Value = ArrGear(29, 21)
+            NUD_Rpm_FinalDrive_A_Pinion.Value = ArrGear(30, 21)
+            NUD_Rpm_FinalDrive_B_Pinion.Value = ArrGear(31, 21)
 
         Catch ex As Exception
         End Try

@@ -8,7 +8,6 @@ Partial Public Class main
     ''' the chain.
     ''' </summary>
     Public Sub Instruction_201(ByVal Data As Integer)
-        Dim M_SIZE_GEAR As Double = 0
         Dim I As Integer = 0
         Select Case (Data)
             Case 1 'GEAR1

@@ -396,12 +396,9 @@ Partial Public Class main
     End Sub
 
     Private Sub Bar1_Scroll(sender As Object, e As ScrollEventArgs) Handles Bar1.Scroll
-        Dim Cnt As Integer = 0
-        Dim temp1 As Double = 0
     End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Dim Cnt As Integer = 0
-        Dim temp1 As Double = 0
 
         ' Mono never raises DataReceived, so the waiting bytes are taken here.
         If OnMono Then SerialPort1_DataReceived(SerialPort1, Nothing)

@@ -184,46 +184,36 @@ Partial Public Class main
     ''' scroll bar briefly takes the old label's value before the new one.
     ''' </summary>
     Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
-        value = CInt(Label121.Text)
         ' Setting Value in code does not raise Scroll, so switching buttons sends nothing; a label
         ' outside the bar's Minimum to Maximum throws ArgumentOutOfRangeException.
-        HScrollBar2.Value = value
+        HScrollBar2.Value = CInt(Label121.Text)
     End Sub
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
-        value = CInt(Label122.Text)
-        HScrollBar2.Value = value
+        HScrollBar2.Value = CInt(Label122.Text)
     End Sub
     Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
-        value = CInt(Label123.Text)
-        HScrollBar2.Value = value
+        HScrollBar2.Value = CInt(Label123.Text)
     End Sub
     Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.CheckedChanged
-        value = CInt(Label124.Text)
-        HScrollBar2.Value = value
+        HScrollBar2.Value = CInt(Label124.Text)
     End Sub
     Private Sub RadioButton9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.CheckedChanged
-        value = CInt(Label125.Text)
-        HScrollBar2.Value = value
+        HScrollBar2.Value = CInt(Label125.Text)
     End Sub
     Private Sub RadioButton10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.CheckedChanged
-        value = CInt(Label126.Text)
-        HScrollBar2.Value = value
+        HScrollBar2.Value = CInt(Label126.Text)
     End Sub
     Private Sub RadioButton11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.CheckedChanged
-        value = CInt(Label127.Text)
-        HScrollBar2.Value = value
+        HScrollBar2.Value = CInt(Label127.Text)
     End Sub
     Private Sub RadioButton12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton12.CheckedChanged
-        value = CInt(Label128.Text)
-        HScrollBar2.Value = value
+        HScrollBar2.Value = CInt(Label128.Text)
     End Sub
     Private Sub RadioButton13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton13.CheckedChanged
-        value = CInt(Label129.Text)
-        HScrollBar2.Value = value
+        HScrollBar2.Value = CInt(Label129.Text)
     End Sub
     Private Sub RadioButton14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton14.CheckedChanged
-        value = CInt(Label130.Text)
-        HScrollBar2.Value = value
+        HScrollBar2.Value = CInt(Label130.Text)
     End Sub
 
     ''' <summary>

@@ -6,8 +6,6 @@ Partial Public Class main
     ''' (1 to 30) and the second is the row. An index outside the array's bounds throws.
     ''' </summary>
     Sub SetTimUp(ByRef ArrGear As Array, ByVal GearUp As Integer)
-        Dim varTempx As Double = 0
-
         '**Brake Press**
         Def.Data = ArrGear(1, GearUp)
 
@@ -41,8 +39,7 @@ Partial Public Class main
         Def.Data = ArrGear(2, GearUp)
         Def.Data = ArrGear(3, GearUp)
         ' The raw count is doubled, then divided by 100. A stored 150 gives 150 * 2 / 100 = 3.0.
-        varTempx = (Def.Data * 2) / 100
-        NumericUpDown01U.Value = varTempx
+        NumericUpDown01U.Value = (Def.Data * 2) / 100
 
         '**NumericUpDown02: Fuel Start**
         Def.Byte_L = ArrGear(4, GearUp)
@@ -133,8 +130,6 @@ Partial Public Class main
     ''' reads up to field 31. It also has a fifth flag bit.
     ''' </summary>
     Sub SetTimDw(ByRef Arrgear As Array, ByVal GearDw As Integer)
-        Dim varTempx As Double = 0
-
         '**Brake Press**
         Def.Data = Arrgear(1, GearDw)
         ' Bits 0 to 4 of field 1 drive CheckBox01D to CheckBox05D.
@@ -171,8 +166,7 @@ Partial Public Class main
         '**NumericUpDown01: Time Lag (1 Inc=2ms)**
         Def.Data = Arrgear(2, GearDw)
         Def.Data = Arrgear(3, GearDw)
-        varTempx = (Def.Data * 2) / 100
-        NumericUpDown01D.Value = varTempx
+        NumericUpDown01D.Value = (Def.Data * 2) / 100
 
         '**NumericUpDown02: Fuel Start**
         Def.Byte_L = Arrgear(4, GearDw)

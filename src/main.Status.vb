@@ -51,11 +51,9 @@ Partial Public Class main
             If CheckBox01G.CheckState = CheckState.Checked Then
                 If Def.Data <> 0 Then
                     If Def.Data < 10 Then
-                        Dim tempNumericUpDown03S As Decimal
-                        tempNumericUpDown03S = Def.Data
                         ' Auto-follow only accepts gears up to the NumericUpDown03S limit. The
                         ' combo is zero-based, so gear 3 selects index 2.
-                        If tempNumericUpDown03S <= NumericUpDown03S.Value Then
+                        If Def.Data <= NumericUpDown03S.Value Then
                             ComboBox1.SelectedIndex = Def.Data - 1
                             GearIndex = Def.Data
                         Else
