@@ -16,7 +16,7 @@ Partial Public Class main
         Try
 
             'Setup Control 0x65 (pag.17)
-            Data = ArrGear(1, 20)
+            Data = ArrGear(1, StpPntr)
 
             ' Row 20 holds the setup bytes. Index 1 is a bit field, with bit 0 to bit 7 mapped to
             ' CheckBox01S to CheckBox08S in order.
@@ -69,7 +69,7 @@ Partial Public Class main
             End If
 
             'Setup Control 0x66 (pag.17)
-            Data = ArrGear(2, 20)
+            Data = ArrGear(2, StpPntr)
 
             ' A set bit selects RadioButton3 and a clear bit selects RadioButton4. Both are
             ' written so exactly one is checked.
@@ -127,17 +127,17 @@ Partial Public Class main
             End If
 
             'Setup Control 0x67 (pag.17)(Shift Pulse Torque L&H Byte)
-            Byte_L = ArrGear(3, 20)
-            Byte_H = ArrGear(4, 20)
+            Byte_L = ArrGear(3, StpPntr)
+            Byte_H = ArrGear(4, StpPntr)
             NumericUpDown01S.Value = Byte2ToInteger(Byte_L, Byte_H)
 
             'Setup Control 0x68 (pag.17)(End Load Pulse Torque L&H Byte)
-            Byte_L = ArrGear(5, 20)
-            Byte_H = ArrGear(6, 20)
+            Byte_L = ArrGear(5, StpPntr)
+            Byte_H = ArrGear(6, StpPntr)
             NumericUpDown02S.Value = Byte2ToInteger(Byte_L, Byte_H)
 
             'Setup Control 0x69 (pag.17)
-            Data = ArrGear(9, 20)
+            Data = ArrGear(9, StpPntr)
 
             'Limit the gear value <1;9>
             If Data < 1 Then Data = 1
@@ -246,15 +246,15 @@ Partial Public Class main
             End If
 
             'Setup Control 0x6A (pag.17)(Digital Neutra/Lock/Unlock RPM  Trinary L&H Byte)
-            Byte_L = ArrGear(10, 20)
-            Byte_H = ArrGear(11, 20)
+            Byte_L = ArrGear(10, StpPntr)
+            Byte_H = ArrGear(11, StpPntr)
             Y = Byte2ToInteger(Byte_L, Byte_H)
             ' Values above 20000 are cut to 20000 before they reach NumericUpDown04S.
             If Y > 20000 Then Y = 20000       'rpm shift neutral/release/active value Max = 20000 
             NumericUpDown04S.Value = Y
 
             'Setup Control 0x6B (pag.18)/Setup control 2
-            Data = ArrGear(14, 20)
+            Data = ArrGear(14, StpPntr)
 
             ' Index 14 is a second bit field; only bits 0 to 2 are read.
             If StatusBit0(Data) Then 'Releasing the brakes when changing gears
@@ -275,15 +275,15 @@ Partial Public Class main
                 CBX_Setup_Shifting_BlocOutForRevLight.Checked = False
             End If
 
-            NUD_Pump_AccuPressSet_Min.Value = ArrGear(15, 20)
-            NUD_Pump_AccuPressSet_Max.Value = ArrGear(16, 20)
+            NUD_Pump_AccuPressSet_Min.Value = ArrGear(15, StpPntr)
+            NUD_Pump_AccuPressSet_Max.Value = ArrGear(16, StpPntr)
 
             ' Extra headroom added to the progress bar maximum above the configured bar value.
             BarOffset = 10
             ' Stored in tenths, so a byte of 45 shows as 4.5.
-            NUD_Pump_PressSensVoltSet_Min.Value = ArrGear(17, 20) / 10
-            NUD_Pump_PressSensVoltSet_Max.Value = ArrGear(18, 20) / 10
-            NUD_Pump_PressSensVoltSet_MaxBar.Value = ArrGear(19, 20)
+            NUD_Pump_PressSensVoltSet_Min.Value = ArrGear(17, StpPntr) / 10
+            NUD_Pump_PressSensVoltSet_Max.Value = ArrGear(18, StpPntr) / 10
+            NUD_Pump_PressSensVoltSet_MaxBar.Value = ArrGear(19, StpPntr)
 
             'Set Pump panel marker
             ProgressBar2.Maximum = NUD_Pump_PressSensVoltSet_MaxBar.Value + BarOffset
