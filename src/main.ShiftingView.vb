@@ -125,13 +125,13 @@ Partial Public Class main
     End Sub
 
     ''' <summary>
-    ''' Fills the downshift panel from column GearDw of Arrgear. Its layout differs from SetTimUp
+    ''' Fills the downshift panel from column GearDw of ArrGear. Its layout differs from SetTimUp
     ''' from field 27 on: 27-28 and 30-31 are byte pairs and 29 is a single clamped byte, so it
     ''' reads up to field 31. It also has a fifth flag bit.
     ''' </summary>
-    Sub SetTimDw(ByRef Arrgear As Array, ByVal GearDw As Integer)
+    Sub SetTimDw(ByRef ArrGear As Array, ByVal GearDw As Integer)
         '**Brake Press**
-        Def.Data = Arrgear(1, GearDw)
+        Def.Data = ArrGear(1, GearDw)
         ' Bits 0 to 4 of field 1 drive CheckBox01D to CheckBox05D.
         If StatusBit0(Def.Data) = True Then
             CheckBox01D.Checked = True
@@ -164,81 +164,81 @@ Partial Public Class main
         End If
 
         '**NumericUpDown01: Time Lag (1 Inc=2ms)**
-        Def.Data = Arrgear(2, GearDw)
-        Def.Data = Arrgear(3, GearDw)
+        Def.Data = ArrGear(2, GearDw)
+        Def.Data = ArrGear(3, GearDw)
         NumericUpDown01D.Value = (Def.Data * 2) / 100
 
         '**NumericUpDown02: Fuel Start**
-        Def.Byte_L = Arrgear(4, GearDw)
-        Def.Byte_H = Arrgear(5, GearDw)
+        Def.Byte_L = ArrGear(4, GearDw)
+        Def.Byte_H = ArrGear(5, GearDw)
         NumericUpDown02D.Value = Byte2ToInteger(Def.Byte_L, Def.Byte_H)
 
         '**NumericUpDown03: Fuel Stop**
-        Def.Byte_L = Arrgear(6, GearDw)
-        Def.Byte_H = Arrgear(7, GearDw)
+        Def.Byte_L = ArrGear(6, GearDw)
+        Def.Byte_H = ArrGear(7, GearDw)
         NumericUpDown03D.Value = Byte2ToInteger(Def.Byte_L, Def.Byte_H)
 
         '**NumericUpDown04: T1 Time**
-        Def.Byte_L = Arrgear(8, GearDw)
-        Def.Byte_H = Arrgear(9, GearDw)
+        Def.Byte_L = ArrGear(8, GearDw)
+        Def.Byte_H = ArrGear(9, GearDw)
         NumericUpDown04D.Value = Byte2ToInteger(Def.Byte_L, Def.Byte_H)
 
         '**NumericUpDown07: Vol Bat Hight**
-        Def.Byte_L = Arrgear(10, GearDw)
-        Def.Byte_H = Arrgear(11, GearDw)
-        Def.Byte_L = Arrgear(12, GearDw)
-        Def.Byte_H = Arrgear(13, GearDw)
-        Def.Byte_L = Arrgear(14, GearDw)
-        Def.Byte_H = Arrgear(15, GearDw)
+        Def.Byte_L = ArrGear(10, GearDw)
+        Def.Byte_H = ArrGear(11, GearDw)
+        Def.Byte_L = ArrGear(12, GearDw)
+        Def.Byte_H = ArrGear(13, GearDw)
+        Def.Byte_L = ArrGear(14, GearDw)
+        Def.Byte_H = ArrGear(15, GearDw)
         NumericUpDown07D.Value = Byte2ToInteger(Def.Byte_L, Def.Byte_H)
 
         '**NumericUpDown08: Vol Bat Low**
-        Def.Byte_L = Arrgear(16, GearDw)
-        Def.Byte_H = Arrgear(17, GearDw)
+        Def.Byte_L = ArrGear(16, GearDw)
+        Def.Byte_H = ArrGear(17, GearDw)
         NumericUpDown08D.Value = Byte2ToInteger(Def.Byte_L, Def.Byte_H)
 
         '**NumericUpDown09: Vol Aver Hight**
-        Def.Byte_L = Arrgear(18, GearDw)
-        Def.Byte_H = Arrgear(19, GearDw)
+        Def.Byte_L = ArrGear(18, GearDw)
+        Def.Byte_H = ArrGear(19, GearDw)
         NumericUpDown09D.Value = Byte2ToInteger(Def.Byte_L, Def.Byte_H)
 
         '**NumericUpDown10: Vol Aver Low**
-        Def.Byte_L = Arrgear(20, GearDw)
-        Def.Byte_H = Arrgear(21, GearDw)
+        Def.Byte_L = ArrGear(20, GearDw)
+        Def.Byte_H = ArrGear(21, GearDw)
         NumericUpDown10D.Value = Byte2ToInteger(Def.Byte_L, Def.Byte_H)
 
         '**NumericUpDown11: Spd MultiPly**
-        Def.Data = Arrgear(22, GearDw)
+        Def.Data = ArrGear(22, GearDw)
         If Def.Data > 100 Then
             Def.Data = 100
         End If
         NumericUpDown11D.Value = Def.Data
 
         '**NumericUpDown12: Spd Offset**
-        Def.Byte_L = Arrgear(23, GearDw)
-        Def.Byte_H = Arrgear(24, GearDw)
+        Def.Byte_L = ArrGear(23, GearDw)
+        Def.Byte_H = ArrGear(24, GearDw)
         NumericUpDown12D.Value = Byte2ToInteger(Def.Byte_L, Def.Byte_H)
 
         '**NumericUpDown13: Volt Offset**
-        Def.Byte_L = Arrgear(25, GearDw)
-        Def.Byte_H = Arrgear(26, GearDw)
+        Def.Byte_L = ArrGear(25, GearDw)
+        Def.Byte_H = ArrGear(26, GearDw)
         NumericUpDown13D.Value = Byte2ToInteger(Def.Byte_L, Def.Byte_H)
 
         '**NumericUpDown14: Rpm Offset**
-        Def.Byte_L = Arrgear(27, GearDw)
-        Def.Byte_H = Arrgear(28, GearDw)
+        Def.Byte_L = ArrGear(27, GearDw)
+        Def.Byte_H = ArrGear(28, GearDw)
         NumericUpDown14D.Value = Byte2ToInteger(Def.Byte_L, Def.Byte_H)
 
         '**NumericUpDown15: RPM Offset**
-        Def.Data = Arrgear(29, GearDw)
+        Def.Data = ArrGear(29, GearDw)
         If Def.Data > 100 Then
             Def.Data = 100
         End If
         NumericUpDown15D.Value = Def.Data
 
         '**NumericUpDown16: Load Offset**
-        Def.Byte_L = Arrgear(30, GearDw)
-        Def.Byte_H = Arrgear(31, GearDw)
+        Def.Byte_L = ArrGear(30, GearDw)
+        Def.Byte_H = ArrGear(31, GearDw)
         NumericUpDown16D.Value = Byte2ToInteger(Def.Byte_L, Def.Byte_H)
     End Sub
 
