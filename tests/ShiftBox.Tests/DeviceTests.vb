@@ -1,4 +1,4 @@
-''' <summary>Jobs that go through SerialPort1, paired with the device stand-in over a pty.</summary>
+''' <summary>What the program does through SerialPort1, paired with the device stand-in over a pty.</summary>
 Public Class DeviceTests
 
     <Fact>
