@@ -7,10 +7,6 @@ Imports System.IO.Ports
 Partial Public Class main
     Inherits System.Windows.Forms.Form
 
-#Region " DECLARATION "
-
-#End Region
-
 #Region " PARAMETER SETTING CLICK "
     ''' <summary>
     ''' Start and stop send instructions 12 and 13 with column 0 of ArrGear.
