@@ -486,7 +486,7 @@ Partial Public Class main
     ''' Sets bit 0 of row 1 for the selected gear. The CheckState value is passed as the bit.
     ''' </summary>
     Private Sub CheckBox01U_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox01U.CheckedChanged
-        Dim row As Integer = 0
+        Dim gear As Integer = 0
         Def.Data = Def.ArrGear(1, Def.GearUp)
         Def.Bit = CheckBox01U.CheckState
         Def.Data = FUN.TransferBit0(Def.Data, Def.Bit)
@@ -495,11 +495,11 @@ Partial Public Class main
         ' copied to gears 1 to 9. Gear 0 is never included.
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.Data = Def.ArrGear(1, row)
+                For gear = 1 To 9
+                    Def.Data = Def.ArrGear(1, gear)
                     Def.Bit = CheckBox01U.CheckState
                     Def.Data = FUN.TransferBit0(Def.Data, Def.Bit)
-                    Def.ArrGear(1, row) = Def.Data
+                    Def.ArrGear(1, gear) = Def.Data
                 Next
             End If
         End If
@@ -507,7 +507,7 @@ Partial Public Class main
     End Sub
 
     Private Sub CheckBox02U_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox02U.CheckedChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data = Def.ArrGear(1, Def.GearUp)
         Def.Bit = CheckBox02U.CheckState
         ' Bit 1 of the same row 1 byte, with the same copy rule.
@@ -515,17 +515,17 @@ Partial Public Class main
         Def.ArrGear(1, Def.GearUp) = Def.Data
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.Data = Def.ArrGear(1, row)
+                For gear = 1 To 9
+                    Def.Data = Def.ArrGear(1, gear)
                     Def.Bit = CheckBox02U.CheckState
                     Def.Data = FUN.TransferBit1(Def.Data, Def.Bit)
-                    Def.ArrGear(1, row) = Def.Data
+                    Def.ArrGear(1, gear) = Def.Data
                 Next
             End If
         End If
     End Sub
     Private Sub CheckBox03U_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox03U.CheckedChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data = Def.ArrGear(1, Def.GearUp)
         Def.Bit = CheckBox03U.CheckState
         ' Bit 2 of row 1.
@@ -533,17 +533,17 @@ Partial Public Class main
         Def.ArrGear(1, Def.GearUp) = Def.Data
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.Data = Def.ArrGear(1, row)
+                For gear = 1 To 9
+                    Def.Data = Def.ArrGear(1, gear)
                     Def.Bit = CheckBox03U.CheckState
                     Def.Data = FUN.TransferBit2(Def.Data, Def.Bit)
-                    Def.ArrGear(1, row) = Def.Data
+                    Def.ArrGear(1, gear) = Def.Data
                 Next
             End If
         End If
     End Sub
     Private Sub CheckBox04U_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox04U.CheckedChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data = Def.ArrGear(1, Def.GearUp)
         Def.Bit = CheckBox04U.CheckState
         ' Bit 3 of row 1.
@@ -551,31 +551,31 @@ Partial Public Class main
         Def.ArrGear(1, Def.GearUp) = Def.Data
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.Data = Def.ArrGear(1, row)
+                For gear = 1 To 9
+                    Def.Data = Def.ArrGear(1, gear)
                     Def.Bit = CheckBox04U.CheckState
                     Def.Data = FUN.TransferBit3(Def.Data, Def.Bit)
-                    Def.ArrGear(1, row) = Def.Data
+                    Def.ArrGear(1, gear) = Def.Data
                 Next
             End If
         End If
     End Sub
 
     Private Sub NumericUpDown01U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown01U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
 
         ' Stored as 50 times the shown value, so 3 in the box becomes 150.
         Def.ArrGear(3, Def.GearUp) = NumericUpDown01U.Value * 50
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(3, row) = NumericUpDown01U.Value * 50
+                For gear = 1 To 9
+                    Def.ArrGear(3, gear) = NumericUpDown01U.Value * 50
                 Next
             End If
         End If
     End Sub
     Private Sub NumericUpDown02U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown02U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data2 = NumericUpDown02U.Value
         ' A 16-bit value takes two rows, 4 and 5, split by IntegerToByteL and IntegerToByteH.
         ' Later handlers use the pairs 6 and 7, 8 and 9, 14 and 15, and on through 25 and 26.
@@ -583,147 +583,147 @@ Partial Public Class main
         Def.ArrGear(5, Def.GearUp) = FUN.IntegerToByteH(Def.Data2)
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(4, row) = FUN.IntegerToByteL(Def.Data2)
-                    Def.ArrGear(5, row) = FUN.IntegerToByteH(Def.Data2)
+                For gear = 1 To 9
+                    Def.ArrGear(4, gear) = FUN.IntegerToByteL(Def.Data2)
+                    Def.ArrGear(5, gear) = FUN.IntegerToByteH(Def.Data2)
                 Next
             End If
         End If
     End Sub
     Private Sub NumericUpDown03U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown03U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data2 = NumericUpDown03U.Value
         Def.ArrGear(6, Def.GearUp) = FUN.IntegerToByteL(Def.Data2)
         Def.ArrGear(7, Def.GearUp) = FUN.IntegerToByteH(Def.Data2)
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(6, row) = FUN.IntegerToByteL(Def.Data2)
-                    Def.ArrGear(7, row) = FUN.IntegerToByteH(Def.Data2)
+                For gear = 1 To 9
+                    Def.ArrGear(6, gear) = FUN.IntegerToByteL(Def.Data2)
+                    Def.ArrGear(7, gear) = FUN.IntegerToByteH(Def.Data2)
                 Next
             End If
         End If
     End Sub
     Private Sub NumericUpDown04U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown04U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data2 = NumericUpDown04U.Value
         Def.ArrGear(8, Def.GearUp) = FUN.IntegerToByteL(Def.Data2)
         Def.ArrGear(9, Def.GearUp) = FUN.IntegerToByteH(Def.Data2)
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(8, row) = FUN.IntegerToByteL(Def.Data2)
-                    Def.ArrGear(9, row) = FUN.IntegerToByteH(Def.Data2)
+                For gear = 1 To 9
+                    Def.ArrGear(8, gear) = FUN.IntegerToByteL(Def.Data2)
+                    Def.ArrGear(9, gear) = FUN.IntegerToByteH(Def.Data2)
                 Next
             End If
         End If
     End Sub
 
     Private Sub NumericUpDown07U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown07U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data2 = NumericUpDown07U.Value
         Def.ArrGear(14, Def.GearUp) = FUN.IntegerToByteL(Def.Data2)
         Def.ArrGear(15, Def.GearUp) = FUN.IntegerToByteH(Def.Data2)
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(14, row) = FUN.IntegerToByteL(Def.Data2)
-                    Def.ArrGear(15, row) = FUN.IntegerToByteH(Def.Data2)
+                For gear = 1 To 9
+                    Def.ArrGear(14, gear) = FUN.IntegerToByteL(Def.Data2)
+                    Def.ArrGear(15, gear) = FUN.IntegerToByteH(Def.Data2)
                 Next
             End If
         End If
     End Sub
 
     Private Sub NumericUpDown08U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown08U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data2 = NumericUpDown08U.Value
         Def.ArrGear(16, Def.GearUp) = FUN.IntegerToByteL(Def.Data2)
         Def.ArrGear(17, Def.GearUp) = FUN.IntegerToByteH(Def.Data2)
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(16, row) = FUN.IntegerToByteL(Def.Data2)
-                    Def.ArrGear(17, row) = FUN.IntegerToByteH(Def.Data2)
+                For gear = 1 To 9
+                    Def.ArrGear(16, gear) = FUN.IntegerToByteL(Def.Data2)
+                    Def.ArrGear(17, gear) = FUN.IntegerToByteH(Def.Data2)
                 Next
             End If
         End If
     End Sub
     Private Sub NumericUpDown09U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown09U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data2 = NumericUpDown09U.Value
         Def.ArrGear(18, Def.GearUp) = FUN.IntegerToByteL(Def.Data2)
         Def.ArrGear(19, Def.GearUp) = FUN.IntegerToByteH(Def.Data2)
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(18, row) = FUN.IntegerToByteL(Def.Data2)
-                    Def.ArrGear(19, row) = FUN.IntegerToByteH(Def.Data2)
+                For gear = 1 To 9
+                    Def.ArrGear(18, gear) = FUN.IntegerToByteL(Def.Data2)
+                    Def.ArrGear(19, gear) = FUN.IntegerToByteH(Def.Data2)
                 Next
             End If
         End If
     End Sub
     Private Sub NumericUpDown10U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown10U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data2 = NumericUpDown10U.Value
         Def.ArrGear(20, Def.GearUp) = FUN.IntegerToByteL(Def.Data2)
         Def.ArrGear(21, Def.GearUp) = FUN.IntegerToByteH(Def.Data2)
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(20, row) = FUN.IntegerToByteL(Def.Data2)
-                    Def.ArrGear(21, row) = FUN.IntegerToByteH(Def.Data2)
+                For gear = 1 To 9
+                    Def.ArrGear(20, gear) = FUN.IntegerToByteL(Def.Data2)
+                    Def.ArrGear(21, gear) = FUN.IntegerToByteH(Def.Data2)
                 Next
             End If
         End If
     End Sub
     Private Sub NumericUpDown11U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown11U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
         ' This setting takes a single row, 22, and stores the box value directly.
         Def.ArrGear(22, Def.GearUp) = NumericUpDown11U.Value
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(22, row) = NumericUpDown11U.Value
+                For gear = 1 To 9
+                    Def.ArrGear(22, gear) = NumericUpDown11U.Value
                 Next
             End If
         End If
     End Sub
     Private Sub NumericUpDown12U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown12U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data2 = NumericUpDown12U.Value
         Def.ArrGear(23, Def.GearUp) = FUN.IntegerToByteL(Def.Data2)
         Def.ArrGear(24, Def.GearUp) = FUN.IntegerToByteH(Def.Data2)
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(23, row) = FUN.IntegerToByteL(Def.Data2)
-                    Def.ArrGear(24, row) = FUN.IntegerToByteH(Def.Data2)
+                For gear = 1 To 9
+                    Def.ArrGear(23, gear) = FUN.IntegerToByteL(Def.Data2)
+                    Def.ArrGear(24, gear) = FUN.IntegerToByteH(Def.Data2)
                 Next
             End If
         End If
     End Sub
     Private Sub NumericUpDown13U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown13U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
         Def.Data2 = NumericUpDown13U.Value
         Def.ArrGear(25, Def.GearUp) = FUN.IntegerToByteL(Def.Data2)
         Def.ArrGear(26, Def.GearUp) = FUN.IntegerToByteH(Def.Data2)
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(25, row) = FUN.IntegerToByteL(Def.Data2)
-                    Def.ArrGear(26, row) = FUN.IntegerToByteH(Def.Data2)
+                For gear = 1 To 9
+                    Def.ArrGear(25, gear) = FUN.IntegerToByteL(Def.Data2)
+                    Def.ArrGear(26, gear) = FUN.IntegerToByteH(Def.Data2)
                 Next
             End If
         End If
     End Sub
     Private Sub NumericUpDown14U_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown14U.ValueChanged
-        Dim row As Integer
+        Dim gear As Integer
         ' Stores the magnitude, so a negative box value is kept as positive.
         Def.ArrGear(27, Def.GearUp) = Math.Abs(NumericUpDown14U.Value)
         If Def.GearUp <> 0 Then
             If CheckBox_EdtUp.CheckState = CheckState.Checked Then
-                For row = 1 To 9
-                    Def.ArrGear(27, row) = Math.Abs(NumericUpDown14U.Value)
+                For gear = 1 To 9
+                    Def.ArrGear(27, gear) = Math.Abs(NumericUpDown14U.Value)
                 Next
             End If
         End If
